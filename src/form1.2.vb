@@ -1,0 +1,833 @@
+Imports System
+Imports System.IO.Ports
+Imports System.Net.Sockets
+Imports System.Net
+Imports System.Text
+Imports Oracle.ManagedDataAccess.Client
+Imports System.Drawing.Color
+Imports System.Threading.Thread
+
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Both lists start with one empty slot 0, which the disconnect handler removes when it finds
+    ''' it empty. Entries are appended in step, so index i of connectedHioki and connectedIP belongs
+    ''' to the same recorder.
+    ''' </summary>
+    Private connectedHioki(0) As String
+    Private connectedIP(0) As String
+    ''' <summary>
+    ''' Upper bounds 4 and 15 give 5 x 16 entries per recorder, with one set each for recorders 01
+    ''' to 08; the ALM arrays add 5 entries per position.
+    ''' </summary>
+    Private UOM01(4, 15) As String
+    Private UOM02(4, 15) As String
+    Private UOM03(4, 15) As String
+    Private UOM04(4, 15) As String
+    Private UOM05(4, 15) As String
+    Private UOM06(4, 15) As String
+    Private UOM07(4, 15) As String
+    Private UOM08(4, 15) As String
+
+    Private color01(4, 15) As String
+    Private color02(4, 15) As String
+    Private color03(4, 15) As String
+    Private color04(4, 15) As String
+    Private color05(4, 15) As String
+    Private color06(4, 15) As String
+    Private color07(4, 15) As String
+    Private color08(4, 15) As String
+
+    Private comment01(4, 15) As String
+    Private comment02(4, 15) As String
+    Private comment03(4, 15) As String
+    Private comment04(4, 15) As String
+    Private comment05(4, 15) As String
+    Private comment06(4, 15) As String
+    Private comment07(4, 15) As String
+    Private comment08(4, 15) As String
+
+    Private ALM01(4, 15, 4) As HIOKIALARM
+    Private ALM02(4, 15, 4) As HIOKIALARM
+    Private ALM03(4, 15, 4) As HIOKIALARM
+    Private ALM04(4, 15, 4) As HIOKIALARM
+    Private ALM05(4, 15, 4) As HIOKIALARM
+    Private ALM06(4, 15, 4) As HIOKIALARM
+    Private ALM07(4, 15, 4) As HIOKIALARM
+    Private ALM08(4, 15, 4) As HIOKIALARM
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Turns off the cross-thread check, so controls written from non-UI threads do not throw
+        ' InvalidOperationException.
+        System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
+        readLicense()
+
+        gbDBConnection.Enabled = True
+        gbHiokiConnection01.Enabled = False
+        gbHiokiConnection02.Enabled = False
+        gbHiokiConnection03.Enabled = False
+        gbHiokiConnection04.Enabled = False
+        gbHiokiConnection05.Enabled = False
+        gbHiokiConnection06.Enabled = False
+        gbHiokiConnection07.Enabled = False
+        gbHiokiConnection08.Enabled = False
+
+        gbCommandSection01.Enabled = False
+        gbCommandSection02.Enabled = False
+        gbCommandSection03.Enabled = False
+        gbCommandSection04.Enabled = False
+        gbCommandSection05.Enabled = False
+        gbCommandSection06.Enabled = False
+        gbCommandSection07.Enabled = False
+        gbCommandSection08.Enabled = False
+
+        DataCollecting01 = False
+        DataCollecting02 = False
+        DataCollecting03 = False
+        DataCollecting04 = False
+        DataCollecting05 = False
+        DataCollecting06 = False
+        DataCollecting07 = False
+        DataCollecting08 = False
+
+        txtComputerName.Text = System.Net.Dns.GetHostName()
+
+        ' A missing file, a short file (index out of range) or a bad flag all end here; the
+        ' controls assigned before the failure keep the values read from the file.
+        Try
+            readSetting()
+        Catch ex As Exception
+            MessageBox.Show("Failed to read settings, default loaded")
+        End Try
+    End Sub
+    '****************************************************** ETHERNET SOCKET HANDLING ***************************************
+
+    Private Sub btnDBConnect_Click(sender As Object, e As EventArgs) Handles btnDBConnect.Click
+        Try
+            ' Only the sampling procedure is mandatory. Init and heartbeat run only when their
+            ' checkbox is ticked and a procedure name is given.
+            If txtSamplingProc.Text = "" Then
+                MessageBox.Show("Sampling stored procedure must be provided!")
+                Exit Sub
+            End If
+
+
+            ' Returns True or throws. A refused login or an unreachable host shows its message in
+            ' the Catch below, before any group is unlocked.
+            Dim result As Boolean = TestConnection()
+            MessageBox.Show("Connected Successfully", "Test Connection", MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+            If result Then
+                gbDBConnection.Enabled = False
+                gbMiscSettings.Enabled = False
+                txtLogPath.Enabled = False
+                btnLogFilePath.Enabled = False
+
+                gbHiokiConnection01.Enabled = True
+                gbCommandSection01.Enabled = False
+
+                gbHiokiConnection02.Enabled = True
+                gbCommandSection02.Enabled = False
+
+                gbHiokiConnection03.Enabled = True
+                gbCommandSection03.Enabled = False
+
+                gbHiokiConnection04.Enabled = True
+                gbCommandSection04.Enabled = False
+
+                gbHiokiConnection05.Enabled = True
+                gbCommandSection05.Enabled = False
+
+                gbHiokiConnection06.Enabled = True
+                gbCommandSection06.Enabled = False
+                gbHiokiConnection07.Enabled = True
+
+                gbCommandSection07.Enabled = False
+                gbHiokiConnection08.Enabled = True
+                gbCommandSection08.Enabled = False
+
+
+                If chkInitProc.Checked And (Not txtInitProc.Text = "") Then
+                    sendCCMRINIT("Hioki Data Colelctor", "", "")
+                End If
+
+                ' Minutes to milliseconds, e.g. 5 gives 300000. A value of 0 is rejected by
+                ' Timer.Interval and throws into the Catch after the groups above have already
+                ' been switched.
+                HeartBeatTimer.Interval = numHearBeatIntv.Value * 60 * 1000
+                If chkHeatBeatProc.Checked And (Not txtHeartBeatProc.Text = "") Then
+                    HeartBeatTimer.Start()
+                End If
+
+                btnStopAll.Enabled = True
+            Else
+                gbDBConnection.Enabled = True
+                gbMiscSettings.Enabled = False
+
+                gbHiokiConnection01.Enabled = False
+                gbCommandSection01.Enabled = False
+
+                gbHiokiConnection02.Enabled = False
+                gbCommandSection02.Enabled = False
+
+                gbHiokiConnection03.Enabled = False
+                gbCommandSection03.Enabled = False
+
+                gbHiokiConnection04.Enabled = False
+                gbCommandSection04.Enabled = False
+
+                gbHiokiConnection05.Enabled = False
+                gbCommandSection05.Enabled = False
+
+                gbHiokiConnection06.Enabled = False
+                gbCommandSection06.Enabled = False
+                gbHiokiConnection07.Enabled = False
+
+                gbCommandSection07.Enabled = False
+                gbHiokiConnection08.Enabled = False
+                gbCommandSection08.Enabled = False
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Function TestConnection() As Boolean
+        Dim ConnString As String = ConstructConnString()
+        Dim conn As OracleConnection = New OracleConnection()
+        conn.ConnectionString = ConnString
+        conn.Open()
+        conn.Close()
+        Return True
+    End Function
+
+    Private Function ConstructConnString() As String
+        ' Uses the EZ Connect form host:port/service, and every field is trimmed first.
+        Return "DATA SOURCE=" & txtHostName.Text.Trim() & ":" & txtPortNumber.Text.Trim() & "/" & txtServiceName.Text.Trim() &
+           ";USER ID=" & txtUsername.Text.Trim & ";PASSWORD=" & txtPassword.Text.Trim
+    End Function
+
+
+    Private Sub btnHiokiConnect01_Click(sender As Object, e As EventArgs) Handles btnHiokiConnect01.Click
+        Dim connStatus As String
+        Dim idExists As Boolean = False
+        Dim ipExists As Boolean = False
+
+        If txtIP01.Text = "" Or txtPort01.Text = "" Or txtHiokiId01.Text = "" Then
+            MessageBox.Show("Connection details not completed")
+            Exit Sub
+        End If
+
+        If connectedHioki.Length > 0 Then
+            For Each item As String In connectedIP
+                If txtIP01.Text = item Then
+                    ipExists = True
+                    Exit For
+                End If
+            Next
+        End If
+
+
+        If idExists = True Then
+            MessageBox.Show("Hioki has been connected with previous connection")
+            Exit Sub
+        ElseIf ipExists = True Then
+            MessageBox.Show("IP address has been connected with previous connection")
+            Exit Sub
+        End If
+
+
+        connStatus = connectLan(txtIP01.Text, txtPort01.Text, netStream01)
+
+        ' Must match the failure text returned by connectLan.
+        If (Not connStatus = "Connection Failed") Then
+            ' An upper bound of Length grows the array by one, and the new last slot takes this
+            ' recorder.
+            ReDim Preserve connectedHioki(connectedHioki.Length)
+            connectedHioki(connectedHioki.Length - 1) = txtHiokiId01.Text
+
+            ReDim Preserve connectedIP(connectedIP.Length)
+            connectedIP(connectedIP.Length - 1) = txtIP01.Text
+
+
+            txtConnStatus01.Text = connStatus
+
+            gbDBConnection.Enabled = False
+            gbHiokiConnection01.Enabled = True
+            gbCommandSection01.Enabled = True
+            txtConnStatus01.Text = connStatus
+            btnDC01.Enabled = True
+            btnHiokiConnect01.Enabled = False
+
+
+        End If
+
+    End Sub
+
+    Private Sub btnDC01_Click(sender As Object, e As EventArgs) Handles btnDC01.Click
+
+        Dim ctr As Integer
+        Dim index As Integer
+        Dim arrhioki() As String
+        Dim arrIP() As String
+        Dim newSize As Integer
+
+        ' Stops polling and sends the shutdown notice while the stream is still open.
+        btnStop01.PerformClick()
+
+        gbHiokiConnection01.Enabled = True
+        gbCommandSection01.Enabled = False
+
+        If (connectedHioki(0) = "") Then
+            For ctr = 0 To connectedHioki.Length - 2
+                connectedHioki(ctr) = connectedHioki(ctr + 1)
+                connectedIP(ctr) = connectedIP(ctr + 1)
+            Next
+
+            ' An upper bound of Length - 1 keeps the length unchanged; only the entries have moved
+            ' down one place.
+            ReDim Preserve connectedHioki(connectedHioki.Length - 1)
+            ReDim Preserve connectedIP(connectedIP.Length - 1)
+        End If
+
+        ReDim arrhioki(connectedHioki.Length - 1)
+        ReDim arrIP(connectedIP.Length - 1)
+        netStream01.Close()
+
+        index = 0
+        For Each item As String In connectedHioki
+            If (Not item = "") Then
+                arrhioki(index) = item
+                index = index + 1
+            End If
+        Next
+
+        index = 0
+        For Each item As String In connectedIP
+            ' Also drops this recorder's own address so the same IP can be connected again.
+            If (Not item = "") And (Not item = txtIP01.Text) Then
+                arrIP(index) = item
+                index = index + 1
+            End If
+        Next
+
+        ReDim Preserve connectedHioki(connectedHioki.Length - 1)
+        newSize = arrIP.Length
+        ReDim Preserve connectedIP(connectedIP.Length - 1)
+
+        If (connectedHioki.Length > 1) Then
+            For index = 0 To connectedHioki.Length - 1
+                connectedHioki(index) = arrhioki(index)
+                connectedIP(index) = arrIP(index)
+            Next
+        End If
+
+        btnDC01.Enabled = False
+        btnHiokiConnect01.Enabled = True
+        txtConnStatus01.Text = "Connection aborted"
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub get_data()
+    End Sub
+
+    Private Sub start_timer()
+        Timer01.Interval = SAMPLE
+        Timer01.Enabled = True
+    End Sub
+
+    Private Sub ExecuteCommand(strCmd As String)
+    End Sub
+
+    Private Sub btnStop_Click(sender As Object, e As EventArgs) Handles btnStop01.Click
+        Timer01.Stop()
+
+        txtInterval01.Enabled = True
+        txtunit01.Enabled = True
+        txtChanelNum01.Enabled = True
+        txtDataNum01.Enabled = True
+
+        btnStart01.Enabled = True
+        btnStop01.Enabled = False
+        txtStatus01.Text = "Stopped"
+        chkLog01.Enabled = True
+
+
+        ' Runs on every stop, including the one triggered by disconnect.
+        sendCCMRShutdown(txtHiokiId01.Text, txtPort01.Text, txtIP01.Text)
+    End Sub
+
+    Private Sub btnSendAlarm_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub btnSendValue_Click(sender As Object, e As EventArgs)
+    End Sub
+
+
+    Private Sub SendMsgCrLf(ByVal strMsg As String, ByVal funcnetstream As NetworkStream)
+        'without reply
+        Try
+            strMsg = strMsg & vbCrLf
+            ' ASCII encodes one byte per character, so strMsg.Length equals the byte count;
+            ' characters outside ASCII are sent as "?".
+            funcnetstream.Write(Encoding.ASCII.GetBytes(strMsg), 0, strMsg.Length)
+
+        Catch ex As Exception
+            MessageBox.Show("Get data failed")
+        End Try
+    End Sub
+
+    Private Function GetMsgCrLf(ByVal strMsg As String, ByVal funcnetstream As NetworkStream) As String
+        'receive data from hioki
+        Try
+            Dim readstream As Integer
+            Dim strRetMsg As String = Nothing
+
+            strMsg = strMsg & vbCrLf
+
+            funcnetstream.Write(Encoding.ASCII.GetBytes(strMsg), 0, strMsg.Length)
+
+            While True
+                readstream = funcnetstream.ReadByte()
+
+                ' Reads one byte at a time until LF. CR and LF go to MsgBuf and everything else
+                ' forms the reply, which is returned with a fresh CrLf, e.g. "12.5" CR LF comes
+                ' back as "12.5" & vbCrLf.
+                If Chr(readstream) = vbLf Then
+                    MsgBuf = MsgBuf & Chr(readstream)
+                    Exit While
+                Else
+                    If Chr(readstream) = vbCr Then
+                        MsgBuf = MsgBuf & Chr(readstream)
+                    Else
+                        strRetMsg = strRetMsg & Chr(readstream)
+                    End If
+
+                End If
+
+            End While
+
+            strRetMsg = strRetMsg & vbCrLf
+            Return strRetMsg
+
+        Catch ex As Exception
+            ' After this message the function ends without a Return and so yields Nothing.
+            MessageBox.Show("Read data failed, please make sure no other connection connected to hioki.")
+
+        End Try
+    End Function
+
+    Private Function connectLan(ByVal IP As String, ByVal port As String, ByRef netstream As NetworkStream) As String
+        'Connect to hioki
+        Dim tcpcliTemp As TcpClient
+        Dim retVal As String
+
+        Try
+            ' Val takes the leading digits of the port text, e.g. "502x" gives 502, and
+            ' non-numeric text gives 0.
+            tcpcliTemp = New TcpClient(IP, Val(port))
+            netstream = tcpcliTemp.GetStream()
+            ' Timeouts are in milliseconds, so a read or write blocks for up to 100 seconds before
+            ' throwing.
+            netstream.WriteTimeout = 100000
+            netstream.ReadTimeout = 100000
+
+            retVal = "Connected to" & IP & ":" & port
+
+
+        Catch ex As Exception
+            ' Callers compare against this exact text to detect failure; netstream is not assigned
+            ' on this path.
+            retVal = "Connection Failed"
+            MessageBox.Show(ex.Message)
+        End Try
+
+        Return retVal
+
+    End Function
+
+    Private Function SendHeartBeat()
+        Try
+            Dim OraCon As OracleConnection = New OracleConnection()
+            OraCon.ConnectionString = ConstructConnString()
+
+            OraCon.Open()
+            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+            OraCmd.CommandText = txtHeartBeatProc.Text
+            OraCmd.CommandType = CommandType.StoredProcedure
+
+            ' Positional parameters are interface name, port, IP and status; the INIT and STOPPED
+            ' notices use the same four-slot shape.
+            Dim p1 As OracleParameter = New OracleParameter()
+            p1.Value = "Hioki Data Collector"
+            OraCmd.Parameters.Add(p1)
+
+            Dim p2 As OracleParameter = New OracleParameter()
+            p2.Value = ""
+            OraCmd.Parameters.Add(p2)
+
+            Dim p3 As OracleParameter = New OracleParameter()
+            p3.Value = ""
+            OraCmd.Parameters.Add(p3)
+
+            Dim p4 As OracleParameter = New OracleParameter()
+            p4.Value = "HB"
+            OraCmd.Parameters.Add(p4)
+
+            OraCmd.ExecuteNonQuery()
+            OraCon.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Function
+
+    Private Function sendCCMRINIT(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
+        Try
+            Dim OraCon As OracleConnection = New OracleConnection()
+            OraCon.ConnectionString = ConstructConnString()
+            OraCon.Open()
+
+            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+            OraCmd.CommandText = txtInitProc.Text
+            OraCmd.CommandType = CommandType.StoredProcedure
+
+            Dim p1 As OracleParameter = New OracleParameter()
+            p1.Value = Hinterface
+            OraCmd.Parameters.Add(p1)
+
+            Dim p2 As OracleParameter = New OracleParameter()
+            p2.Value = port
+            OraCmd.Parameters.Add(p2)
+
+            Dim p3 As OracleParameter = New OracleParameter()
+            p3.Value = ip
+            OraCmd.Parameters.Add(p3)
+
+            Dim p4 As OracleParameter = New OracleParameter()
+            p4.Value = "INIT"
+            OraCmd.Parameters.Add(p4)
+
+            OraCmd.ExecuteNonQuery()
+            OraCon.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Function
+
+    Private Function sendCCMRShutdown(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
+        Try
+            Dim OraCon As OracleConnection = New OracleConnection()
+            OraCon.ConnectionString = ConstructConnString()
+            OraCon.Open()
+
+
+            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+            OraCmd.CommandText = txtShutdownProc.Text
+            OraCmd.CommandType = CommandType.StoredProcedure
+
+            Dim p1 As OracleParameter = New OracleParameter()
+            p1.Value = Hinterface
+            OraCmd.Parameters.Add(p1)
+
+            Dim p2 As OracleParameter = New OracleParameter()
+            p2.Value = port
+            OraCmd.Parameters.Add(p2)
+
+            Dim p3 As OracleParameter = New OracleParameter()
+            p3.Value = ip
+            OraCmd.Parameters.Add(p3)
+
+            Dim p4 As OracleParameter = New OracleParameter()
+            p4.Value = "STOPPED"
+            OraCmd.Parameters.Add(p4)
+
+            OraCmd.ExecuteNonQuery()
+            OraCon.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Function
+
+    Private Function executeAddData(ByVal value As String, ByVal ofenname As String, ByVal unit As Integer, ByVal ch As Integer,
+                                    ByVal ip As String, ByVal refid As String, ByVal UOM As Integer)
+        ' Opens a new connection for each value. Any failure is shown in a message box, and that
+        ' value is not retried.
+        Try
+            Dim OraCon As OracleConnection = New OracleConnection()
+            OraCon.ConnectionString = ConstructConnString()
+            OraCon.Open()
+
+            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+            OraCmd.CommandText = txtSamplingProc.Text
+            OraCmd.CommandType = CommandType.StoredProcedure
+
+            If ofenname = "" Then
+                ofenname = refid
+            End If
+
+            ' The point name is refid-name-unit-channel, with an empty name replaced by refid. For
+            ' refid "H1", unit 2 and channel 5 this gives "H1-H1-2-5", or "H1-Oven-2-5" for the
+            ' name "Oven".
+            ofenname = refid & "-" & ofenname & "-" & unit.ToString & "-" & ch.ToString
+
+            ' Parameters are unnamed and bound by position, so the order name, unit, channel, IP,
+            ' UOM, value must match the procedure's signature.
+            Dim p1 As OracleParameter = New OracleParameter()
+            p1.Value = ofenname
+            OraCmd.Parameters.Add(p1)
+
+            Dim p2 As OracleParameter = New OracleParameter()
+            p2.Value = unit
+            OraCmd.Parameters.Add(p2)
+
+            Dim p3 As OracleParameter = New OracleParameter()
+            p3.Value = ch
+            OraCmd.Parameters.Add(p3)
+
+            Dim p4 As OracleParameter = New OracleParameter()
+            p4.Value = ip
+            OraCmd.Parameters.Add(p4)
+
+            Dim p5 As OracleParameter = New OracleParameter()
+            p5.Value = UOM
+            OraCmd.Parameters.Add(p5)
+
+            Dim p6 As OracleParameter = New OracleParameter()
+            p6.Value = value
+            OraCmd.Parameters.Add(p6)
+
+            OraCmd.ExecuteNonQuery()
+            OraCon.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Function
+
+    Private Function executeAlarm(ByVal AlmMsg As String, ByVal OFENName As String, ByVal unit As Integer, ByVal ch As Integer,
+                                  ByVal refid As String, ByVal ip As String)
+        Try
+            Dim OraCon As OracleConnection = New OracleConnection()
+            OraCon.ConnectionString = ConstructConnString()
+            OraCon.Open()
+
+            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+            OraCmd.CommandText = txtAlarmProc.Text
+            OraCmd.CommandType = CommandType.StoredProcedure
+
+            If OFENName = "" Then
+                OFENName = refid
+            End If
+
+            OFENName = refid & "-" & OFENName & "-" & unit.ToString & "-" & ch.ToString
+
+            ' Bound by position in the order name, channel, unit, IP, message; channel comes
+            ' before unit here, unlike executeAddData.
+            Dim p1 As OracleParameter = New OracleParameter()
+            p1.Value = OFENName
+            OraCmd.Parameters.Add(p1)
+
+            Dim p2 As OracleParameter = New OracleParameter()
+            p2.Value = ch
+            OraCmd.Parameters.Add(p2)
+
+            Dim p3 As OracleParameter = New OracleParameter()
+            p3.Value = unit
+            OraCmd.Parameters.Add(p3)
+
+            Dim p4 As OracleParameter = New OracleParameter()
+            p4.Value = ip
+            OraCmd.Parameters.Add(p4)
+
+            Dim p5 As OracleParameter = New OracleParameter()
+            p5.Value = AlmMsg
+            OraCmd.Parameters.Add(p5)
+
+            OraCmd.ExecuteNonQuery()
+            OraCon.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Function
+
+
+    Private Function readSetting()
+        Dim line As String
+        Dim params() As String
+
+        ' The file is read from the current working directory as UTF-32 and split on the literal
+        ' token "%*&* "; whatever writes it must use the same encoding and separator.
+        line = My.Computer.FileSystem.ReadAllText("settings", System.Text.Encoding.UTF32)
+        params = Split(line, "%*&* ")
+
+        ' Fixed layout: 0–10 hold database and procedure settings, then 8 fields per recorder from
+        ' index 11 (Id, IP, port, log flag, interval, unit, channel count, data count). Recorder n
+        ' starts at 11 + 8*(n-1), e.g. recorder 3 at 27; index 75 is the log path.
+        txtHostName.Text = params(0)
+        txtPortNumber.Text = params(1)
+        txtServiceName.Text = params(2)
+        txtUsername.Text = params(3)
+        txtPassword.Text = params(4)
+        numHearBeatIntv.Text = params(5)
+
+        txtSamplingProc.Text = params(6)
+        txtAlarmProc.Text = params(7)
+        txtHeartBeatProc.Text = params(8)
+        txtInitProc.Text = params(9)
+        txtShutdownProc.Text = params(10)
+
+
+        txtHiokiId01.Text = params(11)
+        txtIP01.Text = params(12)
+        txtPort01.Text = params(13)
+
+        ' Comparing the string field with 1 converts it to a number, so a non-numeric flag throws,
+        ' and the fields filled in before it keep their file values.
+        If params(14) = 1 Then
+            chkLog01.Checked = True
+        Else
+            chkLog01.Checked = False
+        End If
+        txtInterval01.Text = params(15)
+        txtunit01.Text = params(16)
+        txtChanelNum01.Text = params(17)
+        txtDataNum01.Text = params(18)
+
+        txtHiokiId02.Text = params(19)
+        txtIP02.Text = params(20)
+        txtPort02.Text = params(21)
+
+        If params(22) = 1 Then
+            chkLog02.Checked = True
+        Else
+            chkLog02.Checked = False
+        End If
+        txtInterval02.Text = params(23)
+        txtunit02.Text = params(24)
+        txtChanelNum02.Text = params(25)
+        txtDataNum02.Text = params(26)
+
+        txtHiokiId03.Text = params(27)
+        txtIP03.Text = params(28)
+        txtPort03.Text = params(29)
+
+        If params(30) = 1 Then
+            chkLog03.Checked = True
+        Else
+            chkLog03.Checked = False
+        End If
+        txtInterval03.Text = params(31)
+        txtunit03.Text = params(32)
+        txtChanelNum03.Text = params(33)
+        txtDataNum03.Text = params(34)
+
+        txtHiokiId04.Text = params(35)
+        txtIP04.Text = params(36)
+        txtPort04.Text = params(37)
+
+        If params(38) = 1 Then
+            chkLog04.Checked = True
+        Else
+            chkLog04.Checked = False
+        End If
+        txtInterval04.Text = params(39)
+        txtunit04.Text = params(40)
+        txtChanelNum04.Text = params(41)
+        txtDataNum04.Text = params(42)
+
+        txtHiokiId05.Text = params(43)
+        txtIP05.Text = params(44)
+        txtPort05.Text = params(45)
+
+        If params(46) = 1 Then
+            chkLog05.Checked = True
+        Else
+            chkLog05.Checked = False
+        End If
+
+        txtInterval05.Text = params(47)
+        txtunit05.Text = params(48)
+        txtChanelNum05.Text = params(49)
+        txtDataNum05.Text = params(50)
+
+        txtHiokiId06.Text = params(51)
+        txtIP06.Text = params(52)
+        txtPort06.Text = params(53)
+
+        If params(54) = 1 Then
+            chkLog06.Checked = True
+        Else
+            chkLog06.Checked = False
+        End If
+        txtInterval06.Text = params(55)
+        txtunit06.Text = params(56)
+        txtChanelNum06.Text = params(57)
+        txtDataNum06.Text = params(58)
+
+        txtHiokiId07.Text = params(59)
+        txtIP07.Text = params(60)
+        txtPort07.Text = params(61)
+
+        If params(62) = 1 Then
+            chkLog07.Checked = True
+        Else
+            chkLog07.Checked = False
+        End If
+        txtInterval07.Text = params(63)
+        txtunit07.Text = params(64)
+        txtChanelNum07.Text = params(65)
+        txtDataNum07.Text = params(66)
+
+        txtHiokiId08.Text = params(67)
+        txtIP08.Text = params(68)
+        txtPort08.Text = params(69)
+
+        If params(70) = 1 Then
+            chkLog08.Checked = True
+        Else
+            chkLog08.Checked = False
+        End If
+        txtInterval08.Text = params(71)
+        txtunit08.Text = params(72)
+        txtChanelNum08.Text = params(73)
+        txtDataNum08.Text = params(74)
+
+
+        txtLogPath.Text = params(75)
+
+        ' The four procedure flags are read only when the file has exactly 80 fields. A flag other
+        ' than 1 leaves its box as it was; any other field count clears all four.
+        If params.Length = 80 Then
+            If params(76) = 1 Then
+                chkAlarmProc.Checked = True
+            End If
+            If params(77) = 1 Then
+                chkHeatBeatProc.Checked = True
+            End If
+            If params(78) = 1 Then
+                chkInitProc.Checked = True
+            End If
+            If params(79) = 1 Then
+                chkShutdownProc.Checked = True
+            End If
+        Else
+            chkAlarmProc.Checked = False
+            chkHeatBeatProc.Checked = False
+            chkInitProc.Checked = False
+            chkShutdownProc.Checked = False
+        End If
+
+    End Function
+
+End Class
