@@ -302,6 +302,15 @@ Partial Public Class Form1
         Me.txtLogPath = New System.Windows.Forms.TextBox()
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
         Me.StopAllTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.gbEmail = New System.Windows.Forms.GroupBox()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.txtEmail = New System.Windows.Forms.TextBox()
+        Me.Label104 = New System.Windows.Forms.Label()
+        Me.txtEmailPassword = New System.Windows.Forms.TextBox()
+        Me.Label105 = New System.Windows.Forms.Label()
+        Me.txtSMTP = New System.Windows.Forms.TextBox()
+        Me.Label106 = New System.Windows.Forms.Label()
+        Me.txtEmailPort = New System.Windows.Forms.TextBox()
         Me.gbDBConnection.SuspendLayout()
         Me.gbMiscSettings.SuspendLayout()
         CType(Me.numHearBeatIntv, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -338,6 +347,7 @@ Partial Public Class Form1
         Me.gbCommandSection05.SuspendLayout()
         Me.gbResult05.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
+        Me.gbEmail.SuspendLayout()
         Me.SuspendLayout()
         '
         'gbDBConnection
@@ -3091,12 +3101,95 @@ Partial Public Class Form1
         Me.txtLogPath.Size = New System.Drawing.Size(393, 20)
         Me.txtLogPath.TabIndex = 37
         '
+        'gbEmail
+        '
+        Me.gbEmail.Controls.Add(Me.Label103)
+        Me.gbEmail.Controls.Add(Me.txtEmail)
+        Me.gbEmail.Controls.Add(Me.Label104)
+        Me.gbEmail.Controls.Add(Me.txtEmailPassword)
+        Me.gbEmail.Controls.Add(Me.Label105)
+        Me.gbEmail.Controls.Add(Me.txtSMTP)
+        Me.gbEmail.Controls.Add(Me.Label106)
+        Me.gbEmail.Controls.Add(Me.txtEmailPort)
+        Me.gbEmail.Location = New System.Drawing.Point(955, 155)
+        Me.gbEmail.Name = "gbEmail"
+        Me.gbEmail.Size = New System.Drawing.Size(538, 48)
+        Me.gbEmail.TabIndex = 38
+        Me.gbEmail.TabStop = False
+        Me.gbEmail.Text = "Shutdown E-mail"
+        '
+        'Label103
+        '
+        Me.Label103.AutoSize = True
+        Me.Label103.Location = New System.Drawing.Point(6, 21)
+        Me.Label103.Name = "Label103"
+        Me.Label103.Size = New System.Drawing.Size(38, 13)
+        Me.Label103.TabIndex = 0
+        Me.Label103.Text = "E-mail:"
+        '
+        'txtEmail
+        '
+        Me.txtEmail.Location = New System.Drawing.Point(46, 18)
+        Me.txtEmail.Name = "txtEmail"
+        Me.txtEmail.Size = New System.Drawing.Size(130, 20)
+        Me.txtEmail.TabIndex = 1
+        '
+        'Label104
+        '
+        Me.Label104.AutoSize = True
+        Me.Label104.Location = New System.Drawing.Point(182, 21)
+        Me.Label104.Name = "Label104"
+        Me.Label104.Size = New System.Drawing.Size(56, 13)
+        Me.Label104.TabIndex = 2
+        Me.Label104.Text = "Password:"
+        '
+        'txtEmailPassword
+        '
+        Me.txtEmailPassword.Location = New System.Drawing.Point(240, 18)
+        Me.txtEmailPassword.Name = "txtEmailPassword"
+        Me.txtEmailPassword.Size = New System.Drawing.Size(80, 20)
+        Me.txtEmailPassword.TabIndex = 3
+        Me.txtEmailPassword.UseSystemPasswordChar = True
+        '
+        'Label105
+        '
+        Me.Label105.AutoSize = True
+        Me.Label105.Location = New System.Drawing.Point(326, 21)
+        Me.Label105.Name = "Label105"
+        Me.Label105.Size = New System.Drawing.Size(40, 13)
+        Me.Label105.TabIndex = 4
+        Me.Label105.Text = "SMTP:"
+        '
+        'txtSMTP
+        '
+        Me.txtSMTP.Location = New System.Drawing.Point(366, 18)
+        Me.txtSMTP.Name = "txtSMTP"
+        Me.txtSMTP.Size = New System.Drawing.Size(88, 20)
+        Me.txtSMTP.TabIndex = 5
+        '
+        'Label106
+        '
+        Me.Label106.AutoSize = True
+        Me.Label106.Location = New System.Drawing.Point(460, 21)
+        Me.Label106.Name = "Label106"
+        Me.Label106.Size = New System.Drawing.Size(29, 13)
+        Me.Label106.TabIndex = 6
+        Me.Label106.Text = "Port:"
+        '
+        'txtEmailPort
+        '
+        Me.txtEmailPort.Location = New System.Drawing.Point(490, 18)
+        Me.txtEmailPort.Name = "txtEmailPort"
+        Me.txtEmailPort.Size = New System.Drawing.Size(40, 20)
+        Me.txtEmailPort.TabIndex = 7
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1511, 862)
+        Me.Controls.Add(Me.gbEmail)
         Me.Controls.Add(Me.txtLogPath)
         Me.Controls.Add(Me.Label102)
         Me.Controls.Add(Me.btnLogFilePath)
@@ -3177,6 +3270,8 @@ Partial Public Class Form1
         Me.gbResult05.PerformLayout()
         Me.GroupBox3.ResumeLayout(False)
         Me.GroupBox3.PerformLayout()
+        Me.gbEmail.ResumeLayout(False)
+        Me.gbEmail.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -24,4 +24,38 @@ Partial Public Class Form1
         ''' </summary>
         Dim KIND As String
     End Structure
+
+    ''' <summary>
+    ''' The maker's public key. A licence is the Base64 RSA signature (SHA-256) of this computer's
+    ''' name, made with the maker's private key, which is not part of this program.
+    ''' </summary>
+    Private Const LicensePublicKey As String = "<RSAKeyValue><Modulus>2IlEzeJSXvD+PuQv1dGWMRtCQlofqnLiBd8D/sTFuKdTARP19g3X80KlEnuh8a1vL5ZSiqz8eitgYx3UilkXnVveYniOaxd0Rsemg+6/mFGg8D/r5mLQ6sZVgWXupLnfdhzPIuBxZ1nNrktAWQIGbLRLwfRAgjs6abQc3kWScMxpmYOyDxuTQEd/NdcIjIGHfEZENgaJHhDjrrewayWbgd7Mr1vULBCCKSyq9aHROlddkw5u0dd2RxJqX+dG/cA+3oEgx3eglG66xba047OWy1wG4zC837wvKluutTw6KyTND9ntwS04GSEQuiXe2rVY6M/Hzcrm5ENct3+8zqqsfw==</Modulus><Exponent>AQAB</Exponent></RSAKeyValue>"
+
+    ''' <summary>
+    ''' Reads the licence from the file "license" in the working directory and shows whether it
+    ''' belongs to this computer in txtLicenseStatus.
+    ''' </summary>
+    Private Sub readLicense()
+        If Not System.IO.File.Exists("license") Then
+            txtLicenseStatus.Text = "No license file"
+            Exit Sub
+        End If
+
+        Dim licensed As Boolean = False
+        Try
+            Using rsa As New RSACryptoServiceProvider()
+                rsa.FromXmlString(LicensePublicKey)
+                licensed = rsa.VerifyData(System.Text.Encoding.UTF8.GetBytes(System.Net.Dns.GetHostName()), "SHA256",
+                                          Convert.FromBase64String(System.IO.File.ReadAllText("license").Trim()))
+            End Using
+        Catch ex As FormatException
+            licensed = False
+        End Try
+
+        If licensed Then
+            txtLicenseStatus.Text = "Licensed"
+        Else
+            txtLicenseStatus.Text = "Not licensed"
+        End If
+    End Sub
 End Class

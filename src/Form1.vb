@@ -215,6 +215,15 @@ Partial Public Class Form1
     ''' </summary>
     Friend WithEvents txtLogPath As System.Windows.Forms.TextBox
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents gbEmail As System.Windows.Forms.GroupBox
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents txtEmail As System.Windows.Forms.TextBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents txtEmailPassword As System.Windows.Forms.TextBox
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents txtSMTP As System.Windows.Forms.TextBox
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents txtEmailPort As System.Windows.Forms.TextBox
 
     Friend WithEvents chkShutdownProc As System.Windows.Forms.CheckBox
     Friend WithEvents chkInitProc As System.Windows.Forms.CheckBox

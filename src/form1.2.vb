@@ -154,7 +154,7 @@ Partial Public Class Form1
 
 
                 If chkInitProc.Checked And (Not txtInitProc.Text = "") Then
-                    sendCCMRINIT("Hioki Data Colelctor", "", "")
+                    sendCCMRINIT("Hioki Data Collector", "", "")
                 End If
 
                 ' Minutes to milliseconds, e.g. 5 gives 300000. A value of 0 is rejected by
@@ -352,6 +352,7 @@ Partial Public Class Form1
 
     Private Sub btnStop_Click(sender As Object, e As EventArgs) Handles btnStop01.Click
         Timer01.Stop()
+        DataCollecting01 = False
 
         txtInterval01.Enabled = True
         txtunit01.Enabled = True
@@ -366,6 +367,500 @@ Partial Public Class Form1
 
         ' Runs on every stop, including the one triggered by disconnect.
         sendCCMRShutdown(txtHiokiId01.Text, txtPort01.Text, txtIP01.Text)
+    End Sub
+
+    '****************************************************** SLOTS 02 TO 08 ***************************************
+
+    ''' <summary>
+    ''' Connect, Disconnect and Stop of slots 02 to 08 work as slot 01's handlers do, on the members
+    ''' of the slot whose handler calls them.
+    ''' </summary>
+    Private Sub HiokiConnect(txtIP As TextBox, txtPort As TextBox, txtHiokiId As TextBox, txtConnStatus As TextBox,
+                             ByRef netStream As NetworkStream, gbHiokiConnection As GroupBox, gbCommandSection As GroupBox,
+                             btnDC As Button, btnHiokiConnect As Button)
+        Dim connStatus As String
+        Dim ipExists As Boolean = False
+
+        If txtIP.Text = "" Or txtPort.Text = "" Or txtHiokiId.Text = "" Then
+            MessageBox.Show("Connection details not completed")
+            Exit Sub
+        End If
+
+        For Each item As String In connectedIP
+            If txtIP.Text = item Then
+                ipExists = True
+                Exit For
+            End If
+        Next
+
+        If ipExists = True Then
+            MessageBox.Show("IP address has been connected with previous connection")
+            Exit Sub
+        End If
+
+        connStatus = connectLan(txtIP.Text, txtPort.Text, netStream)
+
+        If (Not connStatus = "Connection Failed") Then
+            ReDim Preserve connectedHioki(connectedHioki.Length)
+            connectedHioki(connectedHioki.Length - 1) = txtHiokiId.Text
+
+            ReDim Preserve connectedIP(connectedIP.Length)
+            connectedIP(connectedIP.Length - 1) = txtIP.Text
+
+            gbDBConnection.Enabled = False
+            gbHiokiConnection.Enabled = True
+            gbCommandSection.Enabled = True
+            txtConnStatus.Text = connStatus
+            btnDC.Enabled = True
+            btnHiokiConnect.Enabled = False
+        End If
+    End Sub
+
+    Private Sub HiokiDisconnect(btnStop As Button, gbHiokiConnection As GroupBox, gbCommandSection As GroupBox,
+                                netStream As NetworkStream, txtIP As TextBox, txtConnStatus As TextBox,
+                                btnDC As Button, btnHiokiConnect As Button)
+        Dim ctr As Integer
+        Dim index As Integer
+        Dim arrhioki() As String
+        Dim arrIP() As String
+
+        btnStop.PerformClick()
+
+        gbHiokiConnection.Enabled = True
+        gbCommandSection.Enabled = False
+
+        If (connectedHioki(0) = "") Then
+            For ctr = 0 To connectedHioki.Length - 2
+                connectedHioki(ctr) = connectedHioki(ctr + 1)
+                connectedIP(ctr) = connectedIP(ctr + 1)
+            Next
+        End If
+
+        ReDim arrhioki(connectedHioki.Length - 1)
+        ReDim arrIP(connectedIP.Length - 1)
+        netStream.Close()
+
+        index = 0
+        For Each item As String In connectedHioki
+            If (Not item = "") Then
+                arrhioki(index) = item
+                index = index + 1
+            End If
+        Next
+
+        index = 0
+        For Each item As String In connectedIP
+            If (Not item = "") And (Not item = txtIP.Text) Then
+                arrIP(index) = item
+                index = index + 1
+            End If
+        Next
+
+        If (connectedHioki.Length > 1) Then
+            For index = 0 To connectedHioki.Length - 1
+                connectedHioki(index) = arrhioki(index)
+                connectedIP(index) = arrIP(index)
+            Next
+        End If
+
+        btnDC.Enabled = False
+        btnHiokiConnect.Enabled = True
+        txtConnStatus.Text = "Connection aborted"
+    End Sub
+
+    Private Sub HiokiStop(timer As Timer, txtInterval As TextBox, txtunit As TextBox, txtChanelNum As TextBox,
+                          txtDataNum As TextBox, btnStart As Button, btnStop As Button, txtStatus As TextBox,
+                          chkLog As CheckBox, txtHiokiId As TextBox, txtPort As TextBox, txtIP As TextBox)
+        timer.Stop()
+
+        txtInterval.Enabled = True
+        txtunit.Enabled = True
+        txtChanelNum.Enabled = True
+        txtDataNum.Enabled = True
+
+        btnStart.Enabled = True
+        btnStop.Enabled = False
+        txtStatus.Text = "Stopped"
+        chkLog.Enabled = True
+
+        sendCCMRShutdown(txtHiokiId.Text, txtPort.Text, txtIP.Text)
+    End Sub
+
+    '****************************************************** COLLECTING ***************************************
+
+    ''' <summary>
+    ''' Start of any slot: reads the slot's comments and alarm settings from its recorder, chooses
+    ''' its log folder and locks what Stop unlocks. SAMPLE then holds the interval in ms. Returns
+    ''' False, with the error shown, when the recorder could not be read.
+    ''' </summary>
+    Private Function StartCollecting(netstream As NetworkStream, comment(,) As String, ALM(,,) As HIOKIALARM,
+                                     ByRef LogPath As String, txtInterval As TextBox, txtunit As TextBox,
+                                     txtChanelNum As TextBox, txtDataNum As TextBox, chkLog As CheckBox,
+                                     txtHiokiId As TextBox, btnStart As Button, btnStop As Button,
+                                     txtStatus As TextBox) As Boolean
+        Dim chName As String
+        Try
+            SAMPLE = Val(txtInterval.Text) * 1000
+
+            For u As Integer = 1 To Val(txtunit.Text)
+                For c As Integer = 1 To Val(txtChanelNum.Text)
+                    chName = "CH" & u & "_" & c
+                    ' CHu_c,"text"
+                    comment(u, c) = ReplyField(GetMsgCrLf(":COMMent:CH? " & chName, netstream), 1).Trim(""""c)
+                    For k As Integer = 1 To 4
+                        ' CHu_c,k,value
+                        ALM(u, c, k).KIND = ReplyField(GetMsgCrLf(":ALARm:KIND? " & chName & "," & k, netstream), 2)
+                        ALM(u, c, k).LowerLimit = Val(ReplyField(GetMsgCrLf(":ALARm:LOWer? " & chName & "," & k, netstream), 2))
+                        ALM(u, c, k).upperlimit = Val(ReplyField(GetMsgCrLf(":ALARm:UPPer? " & chName & "," & k, netstream), 2))
+                    Next
+                Next
+            Next
+
+            LogPath = ""
+            If chkLog.Checked Then
+                LogPath = Path.Combine(txtLogPath.Text, txtHiokiId.Text)
+                Directory.CreateDirectory(LogPath)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return False
+        End Try
+
+        txtInterval.Enabled = False
+        txtunit.Enabled = False
+        txtChanelNum.Enabled = False
+        txtDataNum.Enabled = False
+        chkLog.Enabled = False
+
+        btnStart.Enabled = False
+        btnStop.Enabled = True
+        txtStatus.Text = "Running"
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The field at index of a recorder's reply, the last field keeping any commas it holds.
+    ''' </summary>
+    Private Function ReplyField(reply As String, index As Integer) As String
+        Return Split(reply.Trim(), ",", index + 1)(index).Trim()
+    End Function
+
+    ''' <summary>
+    ''' One tick of any slot: takes a reading and sends, checks, shows and logs every channel's value.
+    ''' </summary>
+    Private Sub CollectReading(netstream As NetworkStream, comment(,) As String, UOM(,) As String, ALM(,,) As HIOKIALARM,
+                               LogPath As String, txtunit As TextBox, txtChanelNum As TextBox, txtIP As TextBox,
+                               txtHiokiId As TextBox, txtResult As TextBox)
+        Dim readAt As DateTime = DateTime.Now
+        Dim value As Double
+        Dim result As String = readAt.ToString("yyyy-MM-dd HH:mm:ss")
+        Dim logLine As String = result
+
+        SendMsgCrLf(":MEMory:GETReal", netstream)
+
+        For u As Integer = 1 To Val(txtunit.Text)
+            For c As Integer = 1 To Val(txtChanelNum.Text)
+                value = Val(GetMsgCrLf(":MEMory:VREAL? CH" & u & "_" & c, netstream))
+
+                executeAddData(value, comment(u, c), u, c, txtIP.Text, txtHiokiId.Text, UOM(u, c))
+                For k As Integer = 1 To 4
+                    If AlarmRaised(ALM(u, c, k), value) And chkAlarmProc.Checked And (Not txtAlarmProc.Text = "") Then
+                        executeAlarm(ALM(u, c, k).KIND & " alarm " & k & ", value " & value, comment(u, c), u, c,
+                                     txtHiokiId.Text, txtIP.Text)
+                    End If
+                Next
+
+                result = result & vbCrLf & "CH" & u & "_" & c & " = " & value
+                logLine = logLine & "," & value
+            Next
+        Next
+
+        txtResult.Text = result
+        If LogPath <> "" Then
+            File.AppendAllText(Path.Combine(LogPath, readAt.ToString("yyyyMMdd") & ".csv"), logLine & vbCrLf)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' HIGH is raised above upperlimit, LOW below LowerLimit, IN within both limits and OUT outside
+    ''' them; OFF or an empty KIND raises nothing.
+    ''' </summary>
+    Private Function AlarmRaised(alarm As HIOKIALARM, value As Double) As Boolean
+        Select Case alarm.KIND
+            Case "HIGH"
+                Return value > alarm.upperlimit
+            Case "LOW"
+                Return value < alarm.LowerLimit
+            Case "IN"
+                Return value >= alarm.LowerLimit And value <= alarm.upperlimit
+            Case "OUT"
+                Return value < alarm.LowerLimit Or value > alarm.upperlimit
+            Case Else
+                Return False
+        End Select
+    End Function
+
+    '****************************************************** SLOT HANDLERS ***************************************
+
+    Private Sub btnStart01_Click(sender As Object, e As EventArgs) Handles btnStart01.Click
+        If StartCollecting(netStream01, comment01, ALM01, LogPath01, txtInterval01, txtunit01, txtChanelNum01, txtDataNum01,
+                           chkLog01, txtHiokiId01, btnStart01, btnStop01, txtStatus01) Then
+            DataCollecting01 = True
+            start_timer()
+        End If
+    End Sub
+
+    Private Sub Timer01_Tick(sender As Object, e As EventArgs) Handles Timer01.Tick
+        CollectReading(netStream01, comment01, UOM01, ALM01, LogPath01, txtunit01, txtChanelNum01, txtIP01, txtHiokiId01, txtResult01)
+    End Sub
+
+    Private Sub btnStart02_Click(sender As Object, e As EventArgs) Handles btnStart02.Click
+        If StartCollecting(netStream02, comment02, ALM02, LogPath02, txtInterval02, txtunit02, txtChanelNum02, txtDataNum02,
+                           chkLog02, txtHiokiId02, btnStart02, btnStop02, txtStatus02) Then
+            DataCollecting02 = True
+            Timer02.Interval = SAMPLE
+            Timer02.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Timer02_Tick(sender As Object, e As EventArgs) Handles Timer02.Tick
+        CollectReading(netStream02, comment02, UOM02, ALM02, LogPath02, txtunit02, txtChanelNum02, txtIP02, txtHiokiId02, txtResult02)
+    End Sub
+
+    Private Sub btnHiokiConnect02_Click(sender As Object, e As EventArgs) Handles btnHiokiConnect02.Click
+        HiokiConnect(txtIP02, txtPort02, txtHiokiId02, txtConnStatus02, netStream02, gbHiokiConnection02, gbCommandSection02,
+                     btnDC02, btnHiokiConnect02)
+    End Sub
+
+    Private Sub btnDC02_Click(sender As Object, e As EventArgs) Handles btnDC02.Click
+        HiokiDisconnect(btnStop02, gbHiokiConnection02, gbCommandSection02, netStream02, txtIP02, txtConnStatus02,
+                        btnDC02, btnHiokiConnect02)
+    End Sub
+
+    Private Sub btnStop02_Click(sender As Object, e As EventArgs) Handles btnStop02.Click
+        DataCollecting02 = False
+        HiokiStop(Timer02, txtInterval02, txtunit02, txtChanelNum02, txtDataNum02, btnStart02, btnStop02, txtStatus02,
+                  chkLog02, txtHiokiId02, txtPort02, txtIP02)
+    End Sub
+
+    Private Sub btnStart03_Click(sender As Object, e As EventArgs) Handles btnStart03.Click
+        If StartCollecting(netStream03, comment03, ALM03, LogPath03, txtInterval03, txtunit03, txtChanelNum03, txtDataNum03,
+                           chkLog03, txtHiokiId03, btnStart03, btnStop03, txtStatus03) Then
+            DataCollecting03 = True
+            Timer03.Interval = SAMPLE
+            Timer03.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Timer03_Tick(sender As Object, e As EventArgs) Handles Timer03.Tick
+        CollectReading(netStream03, comment03, UOM03, ALM03, LogPath03, txtunit03, txtChanelNum03, txtIP03, txtHiokiId03, txtResult03)
+    End Sub
+
+    Private Sub btnHiokiConnect03_Click(sender As Object, e As EventArgs) Handles btnHiokiConnect03.Click
+        HiokiConnect(txtIP03, txtPort03, txtHiokiId03, txtConnStatus03, netStream03, gbHiokiConnection03, gbCommandSection03,
+                     btnDC03, btnHiokiConnect03)
+    End Sub
+
+    Private Sub btnDC03_Click(sender As Object, e As EventArgs) Handles btnDC03.Click
+        HiokiDisconnect(btnStop03, gbHiokiConnection03, gbCommandSection03, netStream03, txtIP03, txtConnStatus03,
+                        btnDC03, btnHiokiConnect03)
+    End Sub
+
+    Private Sub btnStop03_Click(sender As Object, e As EventArgs) Handles btnStop03.Click
+        DataCollecting03 = False
+        HiokiStop(Timer03, txtInterval03, txtunit03, txtChanelNum03, txtDataNum03, btnStart03, btnStop03, txtStatus03,
+                  chkLog03, txtHiokiId03, txtPort03, txtIP03)
+    End Sub
+
+    Private Sub btnStart04_Click(sender As Object, e As EventArgs) Handles btnStart04.Click
+        If StartCollecting(netStream04, comment04, ALM04, LogPath04, txtInterval04, txtunit04, txtChanelNum04, txtDataNum04,
+                           chkLog04, txtHiokiId04, btnStart04, btnStop04, txtStatus04) Then
+            DataCollecting04 = True
+            Timer04.Interval = SAMPLE
+            Timer04.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Timer04_Tick(sender As Object, e As EventArgs) Handles Timer04.Tick
+        CollectReading(netStream04, comment04, UOM04, ALM04, LogPath04, txtunit04, txtChanelNum04, txtIP04, txtHiokiId04, txtResult04)
+    End Sub
+
+    Private Sub btnHiokiConnect04_Click(sender As Object, e As EventArgs) Handles btnHiokiConnect04.Click
+        HiokiConnect(txtIP04, txtPort04, txtHiokiId04, txtConnStatus04, netStream04, gbHiokiConnection04, gbCommandSection04,
+                     btnDC04, btnHiokiConnect04)
+    End Sub
+
+    Private Sub btnDC04_Click(sender As Object, e As EventArgs) Handles btnDC04.Click
+        HiokiDisconnect(btnStop04, gbHiokiConnection04, gbCommandSection04, netStream04, txtIP04, txtConnStatus04,
+                        btnDC04, btnHiokiConnect04)
+    End Sub
+
+    Private Sub btnStop04_Click(sender As Object, e As EventArgs) Handles btnStop04.Click
+        DataCollecting04 = False
+        HiokiStop(Timer04, txtInterval04, txtunit04, txtChanelNum04, txtDataNum04, btnStart04, btnStop04, txtStatus04,
+                  chkLog04, txtHiokiId04, txtPort04, txtIP04)
+    End Sub
+
+    Private Sub btnStart05_Click(sender As Object, e As EventArgs) Handles btnStart05.Click
+        If StartCollecting(netStream05, comment05, ALM05, LogPath05, txtInterval05, txtunit05, txtChanelNum05, txtDataNum05,
+                           chkLog05, txtHiokiId05, btnStart05, btnStop05, txtStatus05) Then
+            DataCollecting05 = True
+            Timer05.Interval = SAMPLE
+            Timer05.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Timer05_Tick(sender As Object, e As EventArgs) Handles Timer05.Tick
+        CollectReading(netStream05, comment05, UOM05, ALM05, LogPath05, txtunit05, txtChanelNum05, txtIP05, txtHiokiId05, txtResult05)
+    End Sub
+
+    Private Sub btnHiokiConnect05_Click(sender As Object, e As EventArgs) Handles btnHiokiConnect05.Click
+        HiokiConnect(txtIP05, txtPort05, txtHiokiId05, txtConnStatus05, netStream05, gbHiokiConnection05, gbCommandSection05,
+                     btnDC05, btnHiokiConnect05)
+    End Sub
+
+    Private Sub btnDC05_Click(sender As Object, e As EventArgs) Handles btnDC05.Click
+        HiokiDisconnect(btnStop05, gbHiokiConnection05, gbCommandSection05, netStream05, txtIP05, txtConnStatus05,
+                        btnDC05, btnHiokiConnect05)
+    End Sub
+
+    Private Sub btnStop05_Click(sender As Object, e As EventArgs) Handles btnStop05.Click
+        DataCollecting05 = False
+        HiokiStop(Timer05, txtInterval05, txtunit05, txtChanelNum05, txtDataNum05, btnStart05, btnStop05, txtStatus05,
+                  chkLog05, txtHiokiId05, txtPort05, txtIP05)
+    End Sub
+
+    Private Sub btnStart06_Click(sender As Object, e As EventArgs) Handles btnStart06.Click
+        If StartCollecting(netStream06, comment06, ALM06, LogPath06, txtInterval06, txtunit06, txtChanelNum06, txtDataNum06,
+                           chkLog06, txtHiokiId06, btnStart06, btnStop06, txtStatus06) Then
+            DataCollecting06 = True
+            Timer06.Interval = SAMPLE
+            Timer06.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Timer06_Tick(sender As Object, e As EventArgs) Handles Timer06.Tick
+        CollectReading(netStream06, comment06, UOM06, ALM06, LogPath06, txtunit06, txtChanelNum06, txtIP06, txtHiokiId06, txtResult06)
+    End Sub
+
+    Private Sub btnHiokiConnect06_Click(sender As Object, e As EventArgs) Handles btnHiokiConnect06.Click
+        HiokiConnect(txtIP06, txtPort06, txtHiokiId06, txtConnStatus06, netStream06, gbHiokiConnection06, gbCommandSection06,
+                     btnDC06, btnHiokiConnect06)
+    End Sub
+
+    Private Sub btnDC06_Click(sender As Object, e As EventArgs) Handles btnDC06.Click
+        HiokiDisconnect(btnStop06, gbHiokiConnection06, gbCommandSection06, netStream06, txtIP06, txtConnStatus06,
+                        btnDC06, btnHiokiConnect06)
+    End Sub
+
+    Private Sub btnStop06_Click(sender As Object, e As EventArgs) Handles btnStop06.Click
+        DataCollecting06 = False
+        HiokiStop(Timer06, txtInterval06, txtunit06, txtChanelNum06, txtDataNum06, btnStart06, btnStop06, txtStatus06,
+                  chkLog06, txtHiokiId06, txtPort06, txtIP06)
+    End Sub
+
+    Private Sub btnStart07_Click(sender As Object, e As EventArgs) Handles btnStart07.Click
+        If StartCollecting(netStream07, comment07, ALM07, LogPath07, txtInterval07, txtunit07, txtChanelNum07, txtDataNum07,
+                           chkLog07, txtHiokiId07, btnStart07, btnStop07, txtStatus07) Then
+            DataCollecting07 = True
+            Timer07.Interval = SAMPLE
+            Timer07.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Timer07_Tick(sender As Object, e As EventArgs) Handles Timer07.Tick
+        CollectReading(netStream07, comment07, UOM07, ALM07, LogPath07, txtunit07, txtChanelNum07, txtIP07, txtHiokiId07, txtResult07)
+    End Sub
+
+    Private Sub btnHiokiConnect07_Click(sender As Object, e As EventArgs) Handles btnHiokiConnect07.Click
+        HiokiConnect(txtIP07, txtPort07, txtHiokiId07, txtConnStatus07, netStream07, gbHiokiConnection07, gbCommandSection07,
+                     btnDC07, btnHiokiConnect07)
+    End Sub
+
+    Private Sub btnDC07_Click(sender As Object, e As EventArgs) Handles btnDC07.Click
+        HiokiDisconnect(btnStop07, gbHiokiConnection07, gbCommandSection07, netStream07, txtIP07, txtConnStatus07,
+                        btnDC07, btnHiokiConnect07)
+    End Sub
+
+    Private Sub btnStop07_Click(sender As Object, e As EventArgs) Handles btnStop07.Click
+        DataCollecting07 = False
+        HiokiStop(Timer07, txtInterval07, txtunit07, txtChanelNum07, txtDataNum07, btnStart07, btnStop07, txtStatus07,
+                  chkLog07, txtHiokiId07, txtPort07, txtIP07)
+    End Sub
+
+    Private Sub btnStart08_Click(sender As Object, e As EventArgs) Handles btnStart08.Click
+        If StartCollecting(netStream08, comment08, ALM08, LogPath08, txtInterval08, txtunit08, txtChanelNum08, txtDataNum08,
+                           chkLog08, txtHiokiId08, btnStart08, btnStop08, txtStatus08) Then
+            DataCollecting08 = True
+            Timer08.Interval = SAMPLE
+            Timer08.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Timer08_Tick(sender As Object, e As EventArgs) Handles Timer08.Tick
+        CollectReading(netStream08, comment08, UOM08, ALM08, LogPath08, txtunit08, txtChanelNum08, txtIP08, txtHiokiId08, txtResult08)
+    End Sub
+
+    Private Sub btnHiokiConnect08_Click(sender As Object, e As EventArgs) Handles btnHiokiConnect08.Click
+        HiokiConnect(txtIP08, txtPort08, txtHiokiId08, txtConnStatus08, netStream08, gbHiokiConnection08, gbCommandSection08,
+                     btnDC08, btnHiokiConnect08)
+    End Sub
+
+    Private Sub btnDC08_Click(sender As Object, e As EventArgs) Handles btnDC08.Click
+        HiokiDisconnect(btnStop08, gbHiokiConnection08, gbCommandSection08, netStream08, txtIP08, txtConnStatus08,
+                        btnDC08, btnHiokiConnect08)
+    End Sub
+
+    Private Sub btnStop08_Click(sender As Object, e As EventArgs) Handles btnStop08.Click
+        DataCollecting08 = False
+        HiokiStop(Timer08, txtInterval08, txtunit08, txtChanelNum08, txtDataNum08, btnStart08, btnStop08, txtStatus08,
+                  chkLog08, txtHiokiId08, txtPort08, txtIP08)
+    End Sub
+
+    '****************************************************** HEART BEAT, STOP ALL, LOG FOLDER, CLOSING ***************************************
+
+    Private Sub HeartBeatTimer_Tick(sender As Object, e As EventArgs) Handles HeartBeatTimer.Tick
+        SendHeartBeat()
+    End Sub
+
+    Private Sub btnLogFilePath_Click(sender As Object, e As EventArgs) Handles btnLogFilePath.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            txtLogPath.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+
+    Private Sub btnStopAll_Click(sender As Object, e As EventArgs) Handles btnStopAll.Click
+        StopAllTimer.Start()
+    End Sub
+
+    Private Sub StopAllTimer_Tick(sender As Object, e As EventArgs) Handles StopAllTimer.Tick
+        StopAllTimer.Stop()
+
+        If DataCollecting01 Then btnStop01.PerformClick()
+        If DataCollecting02 Then btnStop02.PerformClick()
+        If DataCollecting03 Then btnStop03.PerformClick()
+        If DataCollecting04 Then btnStop04.PerformClick()
+        If DataCollecting05 Then btnStop05.PerformClick()
+        If DataCollecting06 Then btnStop06.PerformClick()
+        If DataCollecting07 Then btnStop07.PerformClick()
+        If DataCollecting08 Then btnStop08.PerformClick()
+
+        HeartBeatTimer.Stop()
+
+        If chkShutdownProc.Checked And (Not txtShutdownProc.Text = "") Then
+            sendCCMRShutdown("Hioki Data Collector", "", "")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Closing by the user asks for the password; frmPassword ends the program with Application.Exit,
+    ''' whose own closing is let through.
+    ''' </summary>
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            frmPassword.ShowDialog(Me)
+        End If
     End Sub
 
     Private Sub btnSendAlarm_Click(sender As Object, e As EventArgs)

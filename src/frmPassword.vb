@@ -7,7 +7,7 @@ Imports System.Net.Mail
 Public Class frmPassword
 
     Private Sub btnSubmit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSubmit.Click
-        Dim RootPath As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).Replace("file:\", "")
+        Dim RootPath As String = Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).LocalPath)
         Dim PasswordFile As String = "User_Setting\password.txt"
         Dim EmailListFile As String = "User_Setting\email.txt"
         Dim PasswordPath As String = Path.Combine(RootPath, PasswordFile)
