@@ -48,7 +48,8 @@ Partial Public Class Form1
                 licensed = rsa.VerifyData(System.Text.Encoding.UTF8.GetBytes(System.Net.Dns.GetHostName()), "SHA256",
                                           Convert.FromBase64String(System.IO.File.ReadAllText("license").Trim()))
             End Using
-        Catch ex As FormatException
+        Catch ex As Exception
+            ' Not Base64, not a signature of this key's size, or unreadable.
             licensed = False
         End Try
 
