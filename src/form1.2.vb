@@ -227,6 +227,12 @@ Partial Public Class Form1
         End If
 
         If connectedHioki.Length > 0 Then
+            For Each item As String In connectedHioki
+                If txtHiokiId01.Text = item Then
+                    idExists = True
+                    Exit For
+                End If
+            Next
             For Each item As String In connectedIP
                 If txtIP01.Text = item Then
                     ipExists = True
@@ -280,7 +286,7 @@ Partial Public Class Form1
         Dim arrIP() As String
         Dim newSize As Integer
 
-        ' Stops polling and sends the shutdown notice while the stream is still open.
+        ' Stops polling and sends the shutdown notice, when ticked, while the stream is still open.
         btnStop01.PerformClick()
 
         gbHiokiConnection01.Enabled = True
@@ -304,7 +310,7 @@ Partial Public Class Form1
 
         index = 0
         For Each item As String In connectedHioki
-            If (Not item = "") Then
+            If (Not item = "") And (Not item = txtHiokiId01.Text) Then
                 arrhioki(index) = item
                 index = index + 1
             End If
@@ -365,8 +371,11 @@ Partial Public Class Form1
         chkLog01.Enabled = True
 
 
-        ' Runs on every stop, including the one triggered by disconnect.
-        sendCCMRShutdown(txtHiokiId01.Text, txtPort01.Text, txtIP01.Text)
+        ' Runs on every stop, including the one triggered by disconnect, when the shutdown procedure
+        ' is ticked and named.
+        If chkShutdownProc.Checked And (Not txtShutdownProc.Text = "") Then
+            sendCCMRShutdown(txtHiokiId01.Text, txtPort01.Text, txtIP01.Text)
+        End If
     End Sub
 
     '****************************************************** SLOTS 02 TO 08 ***************************************
@@ -379,12 +388,20 @@ Partial Public Class Form1
                              ByRef netStream As NetworkStream, gbHiokiConnection As GroupBox, gbCommandSection As GroupBox,
                              btnDC As Button, btnHiokiConnect As Button)
         Dim connStatus As String
+        Dim idExists As Boolean = False
         Dim ipExists As Boolean = False
 
         If txtIP.Text = "" Or txtPort.Text = "" Or txtHiokiId.Text = "" Then
             MessageBox.Show("Connection details not completed")
             Exit Sub
         End If
+
+        For Each item As String In connectedHioki
+            If txtHiokiId.Text = item Then
+                idExists = True
+                Exit For
+            End If
+        Next
 
         For Each item As String In connectedIP
             If txtIP.Text = item Then
@@ -393,7 +410,10 @@ Partial Public Class Form1
             End If
         Next
 
-        If ipExists = True Then
+        If idExists = True Then
+            MessageBox.Show("Hioki has been connected with previous connection")
+            Exit Sub
+        ElseIf ipExists = True Then
             MessageBox.Show("IP address has been connected with previous connection")
             Exit Sub
         End If
@@ -417,7 +437,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub HiokiDisconnect(btnStop As Button, gbHiokiConnection As GroupBox, gbCommandSection As GroupBox,
-                                netStream As NetworkStream, txtIP As TextBox, txtConnStatus As TextBox,
+                                netStream As NetworkStream, txtIP As TextBox, txtHiokiId As TextBox, txtConnStatus As TextBox,
                                 btnDC As Button, btnHiokiConnect As Button)
         Dim ctr As Integer
         Dim index As Integer
@@ -442,7 +462,7 @@ Partial Public Class Form1
 
         index = 0
         For Each item As String In connectedHioki
-            If (Not item = "") Then
+            If (Not item = "") And (Not item = txtHiokiId.Text) Then
                 arrhioki(index) = item
                 index = index + 1
             End If
@@ -483,7 +503,9 @@ Partial Public Class Form1
         txtStatus.Text = "Stopped"
         chkLog.Enabled = True
 
-        sendCCMRShutdown(txtHiokiId.Text, txtPort.Text, txtIP.Text)
+        If chkShutdownProc.Checked And (Not txtShutdownProc.Text = "") Then
+            sendCCMRShutdown(txtHiokiId.Text, txtPort.Text, txtIP.Text)
+        End If
     End Sub
 
     '****************************************************** COLLECTING ***************************************
@@ -633,7 +655,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC02_Click(sender As Object, e As EventArgs) Handles btnDC02.Click
-        HiokiDisconnect(btnStop02, gbHiokiConnection02, gbCommandSection02, netStream02, txtIP02, txtConnStatus02,
+        HiokiDisconnect(btnStop02, gbHiokiConnection02, gbCommandSection02, netStream02, txtIP02, txtHiokiId02, txtConnStatus02,
                         btnDC02, btnHiokiConnect02)
     End Sub
 
@@ -662,7 +684,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC03_Click(sender As Object, e As EventArgs) Handles btnDC03.Click
-        HiokiDisconnect(btnStop03, gbHiokiConnection03, gbCommandSection03, netStream03, txtIP03, txtConnStatus03,
+        HiokiDisconnect(btnStop03, gbHiokiConnection03, gbCommandSection03, netStream03, txtIP03, txtHiokiId03, txtConnStatus03,
                         btnDC03, btnHiokiConnect03)
     End Sub
 
@@ -691,7 +713,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC04_Click(sender As Object, e As EventArgs) Handles btnDC04.Click
-        HiokiDisconnect(btnStop04, gbHiokiConnection04, gbCommandSection04, netStream04, txtIP04, txtConnStatus04,
+        HiokiDisconnect(btnStop04, gbHiokiConnection04, gbCommandSection04, netStream04, txtIP04, txtHiokiId04, txtConnStatus04,
                         btnDC04, btnHiokiConnect04)
     End Sub
 
@@ -720,7 +742,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC05_Click(sender As Object, e As EventArgs) Handles btnDC05.Click
-        HiokiDisconnect(btnStop05, gbHiokiConnection05, gbCommandSection05, netStream05, txtIP05, txtConnStatus05,
+        HiokiDisconnect(btnStop05, gbHiokiConnection05, gbCommandSection05, netStream05, txtIP05, txtHiokiId05, txtConnStatus05,
                         btnDC05, btnHiokiConnect05)
     End Sub
 
@@ -749,7 +771,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC06_Click(sender As Object, e As EventArgs) Handles btnDC06.Click
-        HiokiDisconnect(btnStop06, gbHiokiConnection06, gbCommandSection06, netStream06, txtIP06, txtConnStatus06,
+        HiokiDisconnect(btnStop06, gbHiokiConnection06, gbCommandSection06, netStream06, txtIP06, txtHiokiId06, txtConnStatus06,
                         btnDC06, btnHiokiConnect06)
     End Sub
 
@@ -778,7 +800,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC07_Click(sender As Object, e As EventArgs) Handles btnDC07.Click
-        HiokiDisconnect(btnStop07, gbHiokiConnection07, gbCommandSection07, netStream07, txtIP07, txtConnStatus07,
+        HiokiDisconnect(btnStop07, gbHiokiConnection07, gbCommandSection07, netStream07, txtIP07, txtHiokiId07, txtConnStatus07,
                         btnDC07, btnHiokiConnect07)
     End Sub
 
@@ -807,7 +829,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC08_Click(sender As Object, e As EventArgs) Handles btnDC08.Click
-        HiokiDisconnect(btnStop08, gbHiokiConnection08, gbCommandSection08, netStream08, txtIP08, txtConnStatus08,
+        HiokiDisconnect(btnStop08, gbHiokiConnection08, gbCommandSection08, netStream08, txtIP08, txtHiokiId08, txtConnStatus08,
                         btnDC08, btnHiokiConnect08)
     End Sub
 
@@ -955,7 +977,7 @@ Partial Public Class Form1
 
     Private Function SendHeartBeat()
         Try
-            Dim OraCon As OracleConnection = New OracleConnection()
+            Using OraCon As OracleConnection = New OracleConnection()
             OraCon.ConnectionString = ConstructConnString()
 
             OraCon.Open()
@@ -983,6 +1005,7 @@ Partial Public Class Form1
 
             OraCmd.ExecuteNonQuery()
             OraCon.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -990,7 +1013,7 @@ Partial Public Class Form1
 
     Private Function sendCCMRINIT(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
         Try
-            Dim OraCon As OracleConnection = New OracleConnection()
+            Using OraCon As OracleConnection = New OracleConnection()
             OraCon.ConnectionString = ConstructConnString()
             OraCon.Open()
 
@@ -1016,6 +1039,7 @@ Partial Public Class Form1
 
             OraCmd.ExecuteNonQuery()
             OraCon.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -1023,7 +1047,7 @@ Partial Public Class Form1
 
     Private Function sendCCMRShutdown(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
         Try
-            Dim OraCon As OracleConnection = New OracleConnection()
+            Using OraCon As OracleConnection = New OracleConnection()
             OraCon.ConnectionString = ConstructConnString()
             OraCon.Open()
 
@@ -1050,6 +1074,7 @@ Partial Public Class Form1
 
             OraCmd.ExecuteNonQuery()
             OraCon.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -1060,7 +1085,7 @@ Partial Public Class Form1
         ' Opens a new connection for each value. Any failure is shown in a message box, and that
         ' value is not retried.
         Try
-            Dim OraCon As OracleConnection = New OracleConnection()
+            Using OraCon As OracleConnection = New OracleConnection()
             OraCon.ConnectionString = ConstructConnString()
             OraCon.Open()
 
@@ -1105,6 +1130,7 @@ Partial Public Class Form1
 
             OraCmd.ExecuteNonQuery()
             OraCon.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -1113,7 +1139,7 @@ Partial Public Class Form1
     Private Function executeAlarm(ByVal AlmMsg As String, ByVal OFENName As String, ByVal unit As Integer, ByVal ch As Integer,
                                   ByVal refid As String, ByVal ip As String)
         Try
-            Dim OraCon As OracleConnection = New OracleConnection()
+            Using OraCon As OracleConnection = New OracleConnection()
             OraCon.ConnectionString = ConstructConnString()
             OraCon.Open()
 
@@ -1151,6 +1177,7 @@ Partial Public Class Form1
 
             OraCmd.ExecuteNonQuery()
             OraCon.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

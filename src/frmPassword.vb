@@ -54,13 +54,15 @@ Public Class frmPassword
                 Mail.Subject = "Hioki Logger Software Turned Off " & DateTime.Now.ToString
                 Mail.Body = "The Software Had Been Turned Off At " & DateTime.Now.ToString & ".Please Do Not Reply."
                 Dim Smtp As New SmtpClient(Form1.txtSMTP.Text.Replace(" ", ""))
-                Dim SmtpPort As Integer = Integer.Parse(Form1.txtEmailPort.Text.Replace(" ", ""))
-                Smtp.Port = SmtpPort
                 Smtp.Credentials = New System.Net.NetworkCredential(Form1.txtEmail.Text.Replace(" ", ""), Form1.txtEmailPassword.Text.Replace(" ", ""))
-                Smtp.EnableSsl = False
+                Smtp.EnableSsl = True
                 Try
+                    Dim SmtpPort As Integer = Integer.Parse(Form1.txtEmailPort.Text.Replace(" ", ""))
+                    Smtp.Port = SmtpPort
                     Smtp.Send(Mail)
                 Catch ex As System.Net.Mail.SmtpException
+                    MessageBox.Show(ex.Message)
+                Catch ex As FormatException
                     MessageBox.Show(ex.Message)
                 End Try
             End If

@@ -22,6 +22,7 @@ Public Class CollectTests
         ConnectDatabase()
         SetUpSlot(1, "CH1_1;25.3;Oven A", "CH1_2;-1.5", "CH2_1;1000;Oven C", "CH2_2;0.125")
         Form.chkLog01.Checked = True
+        Form.chkShutdownProc.Checked = True
         StartSlot(1, 2, 2)
         Assert.Equal("Running", Form.txtStatus01.Text)
         Assert.False(Form.txtunit01.Enabled)
@@ -62,6 +63,7 @@ Public Class CollectTests
 
     <Fact>
     Public Sub EverySlotStartsAndStopsItsOwnCollection()
+        Form.chkShutdownProc.Checked = True
         ConnectDatabase()
         For n As Integer = 1 To 8
             SetUpSlot(n, "CH1_1;" & n)
@@ -78,5 +80,20 @@ Public Class CollectTests
                      Sql("SELECT DISTINCT name, ip, value FROM calls WHERE proc = 'PR_SEND_VALUE' ORDER BY name"))
         Assert.Equal(Enumerable.Range(1, 8).Select(Function(n) "H" & n & "|127.0.0." & n),
                      Sql("SELECT interface, ip FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN' ORDER BY id"))
+    End Sub
+
+    <Fact>
+    Public Sub AFailingSampleCallIsShownAndReleasesItsConnection()
+        Dim backends As Func(Of Integer) = Function() CInt(Sql("SELECT count(*) FROM pg_stat_activity WHERE datname = 'collector'")(0))
+        SetText("txtSamplingProc", "PR_MISSING")
+        ConnectDatabase()
+        SetUpSlot(1, "CH1_1;1")
+        Dim before As Integer = backends()
+        Messages.Clear()
+        StartSlot(1, 1, 1)
+        Assert.True(WaitFor(Function() Messages.Count >= 4))
+        Click("btnStop01")
+        Assert.Contains("pr_missing", Messages(0))
+        Assert.InRange(backends(), 1, before)
     End Sub
 End Class

@@ -30,13 +30,15 @@ Public Class StopAllTests
         Assert.True(WaitFor(Function() Form.txtStatus01.Text = "Stopped" And Form.txtStatus02.Text = "Stopped"))
         Assert.Equal("", Form.txtStatus03.Text)
         Assert.False(Form.HeartBeatTimer.Enabled)
-        Assert.Equal({"H1|STOPPED", "H2|STOPPED"}, Sql("SELECT interface, status FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN' ORDER BY id"))
+        Assert.Empty(Sql("SELECT 1 FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN'"))
 
         Form.chkShutdownProc.Checked = True
+        Click("btnStart01")
+        Click("btnStart02")
         Click("btnStopAll")
         Assert.True(WaitFor(Function() Sql("SELECT 1 FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN'").Count = 3))
-        Assert.Equal("Hioki Data Collector|||STOPPED",
-                     Sql("SELECT interface, port, ip, status FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN' ORDER BY id")(2))
+        Assert.Equal({"H1|15025|127.0.0.1|STOPPED", "H2|15025|127.0.0.2|STOPPED", "Hioki Data Collector|||STOPPED"},
+                     Sql("SELECT interface, port, ip, status FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN' ORDER BY id"))
     End Sub
 
     <Fact>

@@ -33,6 +33,8 @@ Public MustInherit Class Ui
                                     Form.Timer07, Form.Timer08, Form.HeartBeatTimer, Form.StopAllTimer}
             timer.Stop()
         Next
+        ' The password dialog goes first, while its owner can still lay out.
+        My.Forms.frmPassword = Nothing
         Form.Dispose()
         closer.Dispose()
     End Sub

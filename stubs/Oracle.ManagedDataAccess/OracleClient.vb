@@ -11,6 +11,8 @@ Imports Npgsql
 Namespace Oracle.ManagedDataAccess.Client
 
     Public Class OracleConnection
+        Implements IDisposable
+
         Public Property ConnectionString As String
         Friend Connection As NpgsqlConnection
 
@@ -39,6 +41,10 @@ Namespace Oracle.ManagedDataAccess.Client
 
         Public Sub Close()
             If Connection IsNot Nothing Then Connection.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If Connection IsNot Nothing Then Connection.Dispose()
         End Sub
 
         Public Function CreateCommand() As OracleCommand
