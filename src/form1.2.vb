@@ -437,8 +437,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub HiokiDisconnect(btnStop As Button, gbHiokiConnection As GroupBox, gbCommandSection As GroupBox,
-                                netStream As NetworkStream, txtIP As TextBox, txtHiokiId As TextBox, txtConnStatus As TextBox,
-                                btnDC As Button, btnHiokiConnect As Button)
+                                netStream As NetworkStream, txtIP As TextBox, txtHiokiId As TextBox,
+                                txtConnStatus As TextBox, btnDC As Button, btnHiokiConnect As Button)
         Dim ctr As Integer
         Dim index As Integer
         Dim arrhioki() As String
@@ -655,8 +655,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC02_Click(sender As Object, e As EventArgs) Handles btnDC02.Click
-        HiokiDisconnect(btnStop02, gbHiokiConnection02, gbCommandSection02, netStream02, txtIP02, txtHiokiId02, txtConnStatus02,
-                        btnDC02, btnHiokiConnect02)
+        HiokiDisconnect(btnStop02, gbHiokiConnection02, gbCommandSection02, netStream02, txtIP02, txtHiokiId02,
+                        txtConnStatus02, btnDC02, btnHiokiConnect02)
     End Sub
 
     Private Sub btnStop02_Click(sender As Object, e As EventArgs) Handles btnStop02.Click
@@ -684,8 +684,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC03_Click(sender As Object, e As EventArgs) Handles btnDC03.Click
-        HiokiDisconnect(btnStop03, gbHiokiConnection03, gbCommandSection03, netStream03, txtIP03, txtHiokiId03, txtConnStatus03,
-                        btnDC03, btnHiokiConnect03)
+        HiokiDisconnect(btnStop03, gbHiokiConnection03, gbCommandSection03, netStream03, txtIP03, txtHiokiId03,
+                        txtConnStatus03, btnDC03, btnHiokiConnect03)
     End Sub
 
     Private Sub btnStop03_Click(sender As Object, e As EventArgs) Handles btnStop03.Click
@@ -713,8 +713,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC04_Click(sender As Object, e As EventArgs) Handles btnDC04.Click
-        HiokiDisconnect(btnStop04, gbHiokiConnection04, gbCommandSection04, netStream04, txtIP04, txtHiokiId04, txtConnStatus04,
-                        btnDC04, btnHiokiConnect04)
+        HiokiDisconnect(btnStop04, gbHiokiConnection04, gbCommandSection04, netStream04, txtIP04, txtHiokiId04,
+                        txtConnStatus04, btnDC04, btnHiokiConnect04)
     End Sub
 
     Private Sub btnStop04_Click(sender As Object, e As EventArgs) Handles btnStop04.Click
@@ -742,8 +742,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC05_Click(sender As Object, e As EventArgs) Handles btnDC05.Click
-        HiokiDisconnect(btnStop05, gbHiokiConnection05, gbCommandSection05, netStream05, txtIP05, txtHiokiId05, txtConnStatus05,
-                        btnDC05, btnHiokiConnect05)
+        HiokiDisconnect(btnStop05, gbHiokiConnection05, gbCommandSection05, netStream05, txtIP05, txtHiokiId05,
+                        txtConnStatus05, btnDC05, btnHiokiConnect05)
     End Sub
 
     Private Sub btnStop05_Click(sender As Object, e As EventArgs) Handles btnStop05.Click
@@ -771,8 +771,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC06_Click(sender As Object, e As EventArgs) Handles btnDC06.Click
-        HiokiDisconnect(btnStop06, gbHiokiConnection06, gbCommandSection06, netStream06, txtIP06, txtHiokiId06, txtConnStatus06,
-                        btnDC06, btnHiokiConnect06)
+        HiokiDisconnect(btnStop06, gbHiokiConnection06, gbCommandSection06, netStream06, txtIP06, txtHiokiId06,
+                        txtConnStatus06, btnDC06, btnHiokiConnect06)
     End Sub
 
     Private Sub btnStop06_Click(sender As Object, e As EventArgs) Handles btnStop06.Click
@@ -800,8 +800,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC07_Click(sender As Object, e As EventArgs) Handles btnDC07.Click
-        HiokiDisconnect(btnStop07, gbHiokiConnection07, gbCommandSection07, netStream07, txtIP07, txtHiokiId07, txtConnStatus07,
-                        btnDC07, btnHiokiConnect07)
+        HiokiDisconnect(btnStop07, gbHiokiConnection07, gbCommandSection07, netStream07, txtIP07, txtHiokiId07,
+                        txtConnStatus07, btnDC07, btnHiokiConnect07)
     End Sub
 
     Private Sub btnStop07_Click(sender As Object, e As EventArgs) Handles btnStop07.Click
@@ -829,8 +829,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnDC08_Click(sender As Object, e As EventArgs) Handles btnDC08.Click
-        HiokiDisconnect(btnStop08, gbHiokiConnection08, gbCommandSection08, netStream08, txtIP08, txtHiokiId08, txtConnStatus08,
-                        btnDC08, btnHiokiConnect08)
+        HiokiDisconnect(btnStop08, gbHiokiConnection08, gbCommandSection08, netStream08, txtIP08, txtHiokiId08,
+                        txtConnStatus08, btnDC08, btnHiokiConnect08)
     End Sub
 
     Private Sub btnStop08_Click(sender As Object, e As EventArgs) Handles btnStop08.Click
@@ -978,33 +978,33 @@ Partial Public Class Form1
     Private Function SendHeartBeat()
         Try
             Using OraCon As OracleConnection = New OracleConnection()
-            OraCon.ConnectionString = ConstructConnString()
+                OraCon.ConnectionString = ConstructConnString()
 
-            OraCon.Open()
-            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
-            OraCmd.CommandText = txtHeartBeatProc.Text
-            OraCmd.CommandType = CommandType.StoredProcedure
+                OraCon.Open()
+                Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+                OraCmd.CommandText = txtHeartBeatProc.Text
+                OraCmd.CommandType = CommandType.StoredProcedure
 
-            ' Positional parameters are interface name, port, IP and status; the INIT and STOPPED
-            ' notices use the same four-slot shape.
-            Dim p1 As OracleParameter = New OracleParameter()
-            p1.Value = "Hioki Data Collector"
-            OraCmd.Parameters.Add(p1)
+                ' Positional parameters are interface name, port, IP and status; the INIT and STOPPED
+                ' notices use the same four-slot shape.
+                Dim p1 As OracleParameter = New OracleParameter()
+                p1.Value = "Hioki Data Collector"
+                OraCmd.Parameters.Add(p1)
 
-            Dim p2 As OracleParameter = New OracleParameter()
-            p2.Value = ""
-            OraCmd.Parameters.Add(p2)
+                Dim p2 As OracleParameter = New OracleParameter()
+                p2.Value = ""
+                OraCmd.Parameters.Add(p2)
 
-            Dim p3 As OracleParameter = New OracleParameter()
-            p3.Value = ""
-            OraCmd.Parameters.Add(p3)
+                Dim p3 As OracleParameter = New OracleParameter()
+                p3.Value = ""
+                OraCmd.Parameters.Add(p3)
 
-            Dim p4 As OracleParameter = New OracleParameter()
-            p4.Value = "HB"
-            OraCmd.Parameters.Add(p4)
+                Dim p4 As OracleParameter = New OracleParameter()
+                p4.Value = "HB"
+                OraCmd.Parameters.Add(p4)
 
-            OraCmd.ExecuteNonQuery()
-            OraCon.Close()
+                OraCmd.ExecuteNonQuery()
+                OraCon.Close()
             End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -1014,31 +1014,31 @@ Partial Public Class Form1
     Private Function sendCCMRINIT(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
         Try
             Using OraCon As OracleConnection = New OracleConnection()
-            OraCon.ConnectionString = ConstructConnString()
-            OraCon.Open()
+                OraCon.ConnectionString = ConstructConnString()
+                OraCon.Open()
 
-            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
-            OraCmd.CommandText = txtInitProc.Text
-            OraCmd.CommandType = CommandType.StoredProcedure
+                Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+                OraCmd.CommandText = txtInitProc.Text
+                OraCmd.CommandType = CommandType.StoredProcedure
 
-            Dim p1 As OracleParameter = New OracleParameter()
-            p1.Value = Hinterface
-            OraCmd.Parameters.Add(p1)
+                Dim p1 As OracleParameter = New OracleParameter()
+                p1.Value = Hinterface
+                OraCmd.Parameters.Add(p1)
 
-            Dim p2 As OracleParameter = New OracleParameter()
-            p2.Value = port
-            OraCmd.Parameters.Add(p2)
+                Dim p2 As OracleParameter = New OracleParameter()
+                p2.Value = port
+                OraCmd.Parameters.Add(p2)
 
-            Dim p3 As OracleParameter = New OracleParameter()
-            p3.Value = ip
-            OraCmd.Parameters.Add(p3)
+                Dim p3 As OracleParameter = New OracleParameter()
+                p3.Value = ip
+                OraCmd.Parameters.Add(p3)
 
-            Dim p4 As OracleParameter = New OracleParameter()
-            p4.Value = "INIT"
-            OraCmd.Parameters.Add(p4)
+                Dim p4 As OracleParameter = New OracleParameter()
+                p4.Value = "INIT"
+                OraCmd.Parameters.Add(p4)
 
-            OraCmd.ExecuteNonQuery()
-            OraCon.Close()
+                OraCmd.ExecuteNonQuery()
+                OraCon.Close()
             End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -1048,32 +1048,32 @@ Partial Public Class Form1
     Private Function sendCCMRShutdown(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
         Try
             Using OraCon As OracleConnection = New OracleConnection()
-            OraCon.ConnectionString = ConstructConnString()
-            OraCon.Open()
+                OraCon.ConnectionString = ConstructConnString()
+                OraCon.Open()
 
 
-            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
-            OraCmd.CommandText = txtShutdownProc.Text
-            OraCmd.CommandType = CommandType.StoredProcedure
+                Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+                OraCmd.CommandText = txtShutdownProc.Text
+                OraCmd.CommandType = CommandType.StoredProcedure
 
-            Dim p1 As OracleParameter = New OracleParameter()
-            p1.Value = Hinterface
-            OraCmd.Parameters.Add(p1)
+                Dim p1 As OracleParameter = New OracleParameter()
+                p1.Value = Hinterface
+                OraCmd.Parameters.Add(p1)
 
-            Dim p2 As OracleParameter = New OracleParameter()
-            p2.Value = port
-            OraCmd.Parameters.Add(p2)
+                Dim p2 As OracleParameter = New OracleParameter()
+                p2.Value = port
+                OraCmd.Parameters.Add(p2)
 
-            Dim p3 As OracleParameter = New OracleParameter()
-            p3.Value = ip
-            OraCmd.Parameters.Add(p3)
+                Dim p3 As OracleParameter = New OracleParameter()
+                p3.Value = ip
+                OraCmd.Parameters.Add(p3)
 
-            Dim p4 As OracleParameter = New OracleParameter()
-            p4.Value = "STOPPED"
-            OraCmd.Parameters.Add(p4)
+                Dim p4 As OracleParameter = New OracleParameter()
+                p4.Value = "STOPPED"
+                OraCmd.Parameters.Add(p4)
 
-            OraCmd.ExecuteNonQuery()
-            OraCon.Close()
+                OraCmd.ExecuteNonQuery()
+                OraCon.Close()
             End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -1086,50 +1086,50 @@ Partial Public Class Form1
         ' value is not retried.
         Try
             Using OraCon As OracleConnection = New OracleConnection()
-            OraCon.ConnectionString = ConstructConnString()
-            OraCon.Open()
+                OraCon.ConnectionString = ConstructConnString()
+                OraCon.Open()
 
-            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
-            OraCmd.CommandText = txtSamplingProc.Text
-            OraCmd.CommandType = CommandType.StoredProcedure
+                Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+                OraCmd.CommandText = txtSamplingProc.Text
+                OraCmd.CommandType = CommandType.StoredProcedure
 
-            If ofenname = "" Then
-                ofenname = refid
-            End If
+                If ofenname = "" Then
+                    ofenname = refid
+                End If
 
-            ' The point name is refid-name-unit-channel, with an empty name replaced by refid. For
-            ' refid "H1", unit 2 and channel 5 this gives "H1-H1-2-5", or "H1-Oven-2-5" for the
-            ' name "Oven".
-            ofenname = refid & "-" & ofenname & "-" & unit.ToString & "-" & ch.ToString
+                ' The point name is refid-name-unit-channel, with an empty name replaced by refid. For
+                ' refid "H1", unit 2 and channel 5 this gives "H1-H1-2-5", or "H1-Oven-2-5" for the
+                ' name "Oven".
+                ofenname = refid & "-" & ofenname & "-" & unit.ToString & "-" & ch.ToString
 
-            ' Parameters are unnamed and bound by position, so the order name, unit, channel, IP,
-            ' UOM, value must match the procedure's signature.
-            Dim p1 As OracleParameter = New OracleParameter()
-            p1.Value = ofenname
-            OraCmd.Parameters.Add(p1)
+                ' Parameters are unnamed and bound by position, so the order name, unit, channel, IP,
+                ' UOM, value must match the procedure's signature.
+                Dim p1 As OracleParameter = New OracleParameter()
+                p1.Value = ofenname
+                OraCmd.Parameters.Add(p1)
 
-            Dim p2 As OracleParameter = New OracleParameter()
-            p2.Value = unit
-            OraCmd.Parameters.Add(p2)
+                Dim p2 As OracleParameter = New OracleParameter()
+                p2.Value = unit
+                OraCmd.Parameters.Add(p2)
 
-            Dim p3 As OracleParameter = New OracleParameter()
-            p3.Value = ch
-            OraCmd.Parameters.Add(p3)
+                Dim p3 As OracleParameter = New OracleParameter()
+                p3.Value = ch
+                OraCmd.Parameters.Add(p3)
 
-            Dim p4 As OracleParameter = New OracleParameter()
-            p4.Value = ip
-            OraCmd.Parameters.Add(p4)
+                Dim p4 As OracleParameter = New OracleParameter()
+                p4.Value = ip
+                OraCmd.Parameters.Add(p4)
 
-            Dim p5 As OracleParameter = New OracleParameter()
-            p5.Value = UOM
-            OraCmd.Parameters.Add(p5)
+                Dim p5 As OracleParameter = New OracleParameter()
+                p5.Value = UOM
+                OraCmd.Parameters.Add(p5)
 
-            Dim p6 As OracleParameter = New OracleParameter()
-            p6.Value = value
-            OraCmd.Parameters.Add(p6)
+                Dim p6 As OracleParameter = New OracleParameter()
+                p6.Value = value
+                OraCmd.Parameters.Add(p6)
 
-            OraCmd.ExecuteNonQuery()
-            OraCon.Close()
+                OraCmd.ExecuteNonQuery()
+                OraCon.Close()
             End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -1140,43 +1140,43 @@ Partial Public Class Form1
                                   ByVal refid As String, ByVal ip As String)
         Try
             Using OraCon As OracleConnection = New OracleConnection()
-            OraCon.ConnectionString = ConstructConnString()
-            OraCon.Open()
+                OraCon.ConnectionString = ConstructConnString()
+                OraCon.Open()
 
-            Dim OraCmd As OracleCommand = OraCon.CreateCommand()
-            OraCmd.CommandText = txtAlarmProc.Text
-            OraCmd.CommandType = CommandType.StoredProcedure
+                Dim OraCmd As OracleCommand = OraCon.CreateCommand()
+                OraCmd.CommandText = txtAlarmProc.Text
+                OraCmd.CommandType = CommandType.StoredProcedure
 
-            If OFENName = "" Then
-                OFENName = refid
-            End If
+                If OFENName = "" Then
+                    OFENName = refid
+                End If
 
-            OFENName = refid & "-" & OFENName & "-" & unit.ToString & "-" & ch.ToString
+                OFENName = refid & "-" & OFENName & "-" & unit.ToString & "-" & ch.ToString
 
-            ' Bound by position in the order name, channel, unit, IP, message; channel comes
-            ' before unit here, unlike executeAddData.
-            Dim p1 As OracleParameter = New OracleParameter()
-            p1.Value = OFENName
-            OraCmd.Parameters.Add(p1)
+                ' Bound by position in the order name, channel, unit, IP, message; channel comes
+                ' before unit here, unlike executeAddData.
+                Dim p1 As OracleParameter = New OracleParameter()
+                p1.Value = OFENName
+                OraCmd.Parameters.Add(p1)
 
-            Dim p2 As OracleParameter = New OracleParameter()
-            p2.Value = ch
-            OraCmd.Parameters.Add(p2)
+                Dim p2 As OracleParameter = New OracleParameter()
+                p2.Value = ch
+                OraCmd.Parameters.Add(p2)
 
-            Dim p3 As OracleParameter = New OracleParameter()
-            p3.Value = unit
-            OraCmd.Parameters.Add(p3)
+                Dim p3 As OracleParameter = New OracleParameter()
+                p3.Value = unit
+                OraCmd.Parameters.Add(p3)
 
-            Dim p4 As OracleParameter = New OracleParameter()
-            p4.Value = ip
-            OraCmd.Parameters.Add(p4)
+                Dim p4 As OracleParameter = New OracleParameter()
+                p4.Value = ip
+                OraCmd.Parameters.Add(p4)
 
-            Dim p5 As OracleParameter = New OracleParameter()
-            p5.Value = AlmMsg
-            OraCmd.Parameters.Add(p5)
+                Dim p5 As OracleParameter = New OracleParameter()
+                p5.Value = AlmMsg
+                OraCmd.Parameters.Add(p5)
 
-            OraCmd.ExecuteNonQuery()
-            OraCon.Close()
+                OraCmd.ExecuteNonQuery()
+                OraCon.Close()
             End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
