@@ -1,7 +1,7 @@
 -- Stand-in database for a run: PostgreSQL in place of the Oracle server that the program's
 -- stored procedures live on. It makes the role and database "collector" (password "collector")
 -- and the five procedures that the program names by default, with the parameter shapes that
--- form1.2.vb binds. Each procedure stores its call as a row of the table calls.
+-- Form1.Handlers.vb binds. Each procedure stores its call as a row of the table calls.
 -- Load it as the postgres superuser: psql -f stubs/database.sql
 DROP DATABASE IF EXISTS collector WITH (FORCE);
 DROP ROLE IF EXISTS collector;
