@@ -975,7 +975,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Function SendHeartBeat()
+    Private Sub SendHeartBeat()
         Try
             Using OraCon As OracleConnection = New OracleConnection()
                 OraCon.ConnectionString = ConstructConnString()
@@ -1009,9 +1009,9 @@ Partial Public Class Form1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-    End Function
+    End Sub
 
-    Private Function sendCCMRINIT(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
+    Private Sub sendCCMRINIT(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
         Try
             Using OraCon As OracleConnection = New OracleConnection()
                 OraCon.ConnectionString = ConstructConnString()
@@ -1043,9 +1043,9 @@ Partial Public Class Form1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-    End Function
+    End Sub
 
-    Private Function sendCCMRShutdown(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
+    Private Sub sendCCMRShutdown(ByVal Hinterface As String, ByVal port As String, ByVal ip As String)
         Try
             Using OraCon As OracleConnection = New OracleConnection()
                 OraCon.ConnectionString = ConstructConnString()
@@ -1078,9 +1078,9 @@ Partial Public Class Form1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-    End Function
+    End Sub
 
-    Private Function executeAddData(ByVal value As String, ByVal ofenname As String, ByVal unit As Integer, ByVal ch As Integer,
+    Private Sub executeAddData(ByVal value As String, ByVal ofenname As String, ByVal unit As Integer, ByVal ch As Integer,
                                     ByVal ip As String, ByVal refid As String, ByVal UOM As Integer)
         ' Opens a new connection for each value. Any failure is shown in a message box, and that
         ' value is not retried.
@@ -1134,9 +1134,9 @@ Partial Public Class Form1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-    End Function
+    End Sub
 
-    Private Function executeAlarm(ByVal AlmMsg As String, ByVal OFENName As String, ByVal unit As Integer, ByVal ch As Integer,
+    Private Sub executeAlarm(ByVal AlmMsg As String, ByVal OFENName As String, ByVal unit As Integer, ByVal ch As Integer,
                                   ByVal refid As String, ByVal ip As String)
         Try
             Using OraCon As OracleConnection = New OracleConnection()
@@ -1181,10 +1181,10 @@ Partial Public Class Form1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-    End Function
+    End Sub
 
 
-    Private Function readSetting()
+    Private Sub readSetting()
         Dim line As String
         Dim params() As String
 
@@ -1350,6 +1350,6 @@ Partial Public Class Form1
             chkShutdownProc.Checked = False
         End If
 
-    End Function
+    End Sub
 
 End Class
