@@ -263,9 +263,6 @@ Partial Public Class Form1
             ReDim Preserve connectedIP(connectedIP.Length)
             connectedIP(connectedIP.Length - 1) = txtIP01.Text
 
-
-            txtConnStatus01.Text = connStatus
-
             gbDBConnection.Enabled = False
             gbHiokiConnection01.Enabled = True
             gbCommandSection01.Enabled = True
@@ -284,7 +281,6 @@ Partial Public Class Form1
         Dim index As Integer
         Dim arrhioki() As String
         Dim arrIP() As String
-        Dim newSize As Integer
 
         ' Stops polling and sends the shutdown notice, when ticked, while the stream is still open.
         btnStop01.PerformClick()
@@ -326,7 +322,6 @@ Partial Public Class Form1
         Next
 
         ReDim Preserve connectedHioki(connectedHioki.Length - 1)
-        newSize = arrIP.Length
         ReDim Preserve connectedIP(connectedIP.Length - 1)
 
         If (connectedHioki.Length > 1) Then

@@ -57,8 +57,7 @@ Public Class frmPassword
                 Smtp.Credentials = New System.Net.NetworkCredential(Form1.txtEmail.Text.Replace(" ", ""), Form1.txtEmailPassword.Text.Replace(" ", ""))
                 Smtp.EnableSsl = True
                 Try
-                    Dim SmtpPort As Integer = Integer.Parse(Form1.txtEmailPort.Text.Replace(" ", ""))
-                    Smtp.Port = SmtpPort
+                    Smtp.Port = Integer.Parse(Form1.txtEmailPort.Text.Replace(" ", ""))
                     Smtp.Send(Mail)
                 Catch ex As System.Net.Mail.SmtpException
                     MessageBox.Show(ex.Message)
