@@ -37,7 +37,7 @@ Public Class CollectTests
 
         Assert.Equal("Stopped", Form.txtStatus01.Text)
         Assert.True(Form.txtunit01.Enabled)
-        Assert.Equal({"H1|15025|127.0.0.1|STOPPED"}, Sql("SELECT interface, port, ip, status FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN'"))
+        Assert.Equal({"H1|" & RecorderPort & "|127.0.0.1|STOPPED"}, Sql("SELECT interface, port, ip, status FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN'"))
     End Sub
 
     <Fact>

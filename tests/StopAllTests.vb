@@ -37,7 +37,7 @@ Public Class StopAllTests
         Click("btnStart02")
         Click("btnStopAll")
         Assert.True(WaitFor(Function() Sql("SELECT 1 FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN'").Count = 3))
-        Assert.Equal({"H1|15025|127.0.0.1|STOPPED", "H2|15025|127.0.0.2|STOPPED", "Hioki Data Collector|||STOPPED"},
+        Assert.Equal({"H1|" & RecorderPort & "|127.0.0.1|STOPPED", "H2|" & RecorderPort & "|127.0.0.2|STOPPED", "Hioki Data Collector|||STOPPED"},
                      Sql("SELECT interface, port, ip, status FROM calls WHERE proc = 'PR_CCMR_SHUTDOWN' ORDER BY id"))
     End Sub
 
