@@ -1076,7 +1076,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub executeAddData(ByVal value As String, ByVal ofenname As String, ByVal unit As Integer, ByVal ch As Integer,
-                                    ByVal ip As String, ByVal refid As String, ByVal UOM As Integer)
+                               ByVal ip As String, ByVal refid As String, ByVal UOM As Integer)
         ' Opens a new connection for each value. Any failure is shown in a message box, and that
         ' value is not retried.
         Try
@@ -1132,7 +1132,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub executeAlarm(ByVal AlmMsg As String, ByVal OFENName As String, ByVal unit As Integer, ByVal ch As Integer,
-                                  ByVal refid As String, ByVal ip As String)
+                             ByVal refid As String, ByVal ip As String)
         Try
             Using OraCon As OracleConnection = New OracleConnection()
                 OraCon.ConnectionString = ConstructConnString()
